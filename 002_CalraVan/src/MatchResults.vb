@@ -1,0 +1,121 @@
+Imports System.Data.OleDb
+
+Public Class MatchResults
+    Public con As New OleDbConnection
+    Public splittip() As String
+    Public cellenterstr As String
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
+        DataGridView1.Visible = False
+        pnl_delay.Visible = True
+        txt_delay.Text = "Preparing Match Data..."
+        ' DoEvents lets the "Preparing" panel paint before the query below blocks the UI thread.
+        Application.DoEvents()
+
+        Dim gmStr As String = ""
+        Dim comm As New OleDbCommand
+        Dim filter As String
+        Dim compflag As String
+        Dim compname As String
+        Dim config As String
+        Dim constr As String
+        Dim foundthing As OleDbDataReader
+        Dim jg As Integer
+        Dim gh As Integer
+        Dim compout As String
+
+        filter = ""
+        jg = 0
+        gh = 0
+
+        config = " Provider=Microsoft.Ace.OLEDB.12.0; Persist Security Info = False;"
+        constr = "Data Source = " & Application.StartupPath & "\CalraVan.accdb;" & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+        ' The connection is opened once and reused on each later date change.
+        If con.State = ConnectionState.Closed Then
+            con.ConnectionString = config & constr
+            con.Open()
+        End If
+        ' Month and day are padded to two digits so the value is an eight-digit yyyyMMdd number,
+        ' matched unquoted against MatchDate.
+        filter = DateTimePicker1.Value.Year & DateTimePicker1.Value.Month.ToString("00") & DateTimePicker1.Value.Day.ToString("00")
+
+        DataGridView1.Rows.Clear()
+
+        Dim compstring As New OleDbCommand("SELECT f.*, c.CompetitionName, c.SearchString FROM Matches f, Competitions c WHERE f.MatchDate = " & filter & " AND c.SearchString = f.Competition ORDER BY c.SortOrder, f.HomeTeam ASC", con)
+        foundthing = compstring.ExecuteReader
+        While foundthing.Read
+            Dim xxx As Integer = 0
+            ' Rows arrive ordered by SortOrder, so each competition's rows are contiguous. The
+            ' name and flag are looked up only when the competition changes. If no list entry
+            ' matches, the previous name and flag are kept.
+            If compout <> foundthing.Item("SearchString") Then
+                While xxx < UBound(Form1.competitionlist) + 1
+                    If Form1.competitionlist(xxx) = foundthing.Item("SearchString") Then
+                        compflag = Form1.competitionflags(xxx)
+                        compname = Form1.competitionnames(xxx)
+                        xxx = 500
+                    End If
+                    xxx = xxx + 1
+                End While
+                compout = foundthing.Item("SearchString")
+            End If
+
+            DataGridView1.Rows.Add(New Object() {compname, My.Resources.ResourceManager.GetObject(compflag), foundthing.Item("HomeTeam"), foundthing.Item("HomeGoals") & " - " & foundthing.Item("AwayGoals"), foundthing.Item("AwayTeam")})
+        End While
+        foundthing.Close()
+
+        jg = 0
+        filter = DateTimePicker1.Value.ToString("yyyyMMdd")
+        If DataGridView1.Rows.Count > 0 Then
+            ' Clears the first-row selection the grid applies, so no result shows highlighted.
+            DataGridView1.Rows(0).Selected = False
+            DataGridView1.Visible = True
+            pnl_delay.Visible = False
+        Else
+            ' The grid stays hidden and the panel stays visible to show this message.
+            txt_delay.Text = "There are no results in the database for the selected date."
+            Application.DoEvents()
+
+        End If
+    End Sub
+
+    Public Sub datagridview1_CellMouseEnter(ByVal sender As Object, _
+ ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellMouseEnter
+
+
+    End Sub
+
+
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        Dim frm As Form
+
+        ' Columns 2 and 4 are Home and Away, following the designer's column order.
+        If e.ColumnIndex = 2 Or e.ColumnIndex = 4 Then
+
+            Form1.showteam = DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            frm = New TeamView()
+            frm.Tag = "Team_Form_" & Form1.showteam
+            frm.Show()
+
+        End If
+
+    End Sub
+
+    Private Sub FixtureView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Show()
+        Me.Visible = True
+        Application.DoEvents()
+        DateTimePicker1.Value = Now
+        ' The direct call loads the grid even if assigning the date raises no ValueChanged.
+        DateTimePicker1_ValueChanged(sender, e)
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class StakeSaver
+    Inherits System.Windows.Forms.Form
+
+End Class
