@@ -2,6 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 Imports Mono.Data.Sqlite
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' What the tests share: each test runs on a thread of its own, which gives it new default form

@@ -30,8 +30,8 @@ Namespace Global.System.Data.OleDb
             Next
             Dim isNew As Boolean = Not File.Exists(dataSource)
             Dim connection As New SqliteConnection("Data Source=" & dataSource)
-            connection.Open()
             Try
+                connection.Open()
                 If isNew Then
                     Using create As New SqliteCommand(File.ReadAllText(Path.Combine(Path.GetDirectoryName(dataSource), "CalraVan.sql")), connection)
                         create.ExecuteNonQuery()
