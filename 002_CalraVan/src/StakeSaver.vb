@@ -282,6 +282,90 @@ Partial Public Class StakeSaver
 
 
     ''' <summary>
+    ''' Shows the odds box and label of selections 1 to the chosen count and hides the others.
+    ''' </summary>
+    Private Sub cmb_selections_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_selections.SelectedIndexChanged
+        Dim oddsBoxes() As TextBox = {txt_odds1, txt_odds2, txt_odds3, txt_odds4, txt_odds5, txt_odds6, txt_odds7, txt_odds8, txt_odds9}
+        Dim oddsLabels() As Label = {lbl_odds1, lbl_odds2, lbl_odds3, lbl_odds4, lbl_odds5, lbl_odds6, lbl_odds7, lbl_odds8, lbl_odds9}
+        For i As Integer = 0 To oddsBoxes.Length - 1
+            oddsBoxes(i).Visible = i < CInt(cmb_selections.SelectedItem)
+            oddsLabels(i).Visible = oddsBoxes(i).Visible
+        Next
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        pnl_StakeSaver.Visible = TabControl1.SelectedTab Is TabPage1
+        pnl_dutcher.Visible = TabControl1.SelectedTab Is TabPage2
+        pnl_doublechance.Visible = TabControl1.SelectedTab Is TabPage3
+    End Sub
+
+    ''' <summary>
+    ''' Dutching: splits the total stake between the selections that have odds so that each returns the
+    ''' same. A selection's stake is the total times 1 / its odds, over the sum of 1 / odds.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim oddsBoxes() As TextBox = {txt_odds10, txt_odds11, txt_odds12, txt_odds13, txt_odds14, txt_odds15}
+        Dim stakeBoxes() As TextBox = {stk1, stk2, stk3, stk4, stk5, stk6}
+        Dim returnBoxes() As TextBox = {res1, res2, res3, res4, res5, res6}
+        Dim sumOfInverses As Double = 0
+        Dim selectionReturn As Double = 0
+
+        For Each oddsBox As TextBox In oddsBoxes
+            If oddsBox.Text <> "" Then
+                If IsNumeric(oddsBox.Text) = False Then sumOfInverses = 0 : Exit For
+                sumOfInverses = sumOfInverses + 1 / CDbl(oddsBox.Text)
+            End If
+        Next
+        If IsNumeric(TextBox17.Text) = False Or sumOfInverses = 0 Then
+            MsgBox("Please check the entries that you have made.", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+
+        For i As Integer = 0 To oddsBoxes.Length - 1
+            stakeBoxes(i).Text = ""
+            returnBoxes(i).Text = ""
+            If oddsBoxes(i).Text <> "" Then
+                Dim stake As Double = CDbl(TextBox17.Text) * (1 / CDbl(oddsBoxes(i).Text)) / sumOfInverses
+                selectionReturn = stake * CDbl(oddsBoxes(i).Text)
+                stakeBoxes(i).Text = FormatNumber(stake, 2)
+                returnBoxes(i).Text = FormatNumber(selectionReturn, 2)
+            End If
+        Next
+
+        Label16.Text = "At these odds, a winning selection returns less than your total stake."
+        Label16.Visible = Round(selectionReturn, 2) < CDbl(TextBox17.Text)
+        dutchstk.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Double chance: the whole stake on the double chance, against the same total split between the
+    ''' win and the draw so that both return the same.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If IsNumeric(txt_dctotalstake.Text) = False Or IsNumeric(txt_dcodds.Text) = False Or IsNumeric(txt_dcwinodds.Text) = False Or IsNumeric(txt_dcdrawodds.Text) = False Then
+            MsgBox("Please check the entries that you have made.", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+
+        Dim totalStake As Double = CDbl(txt_dctotalstake.Text)
+        Dim winStake As Double = totalStake * (1 / CDbl(txt_dcwinodds.Text)) / (1 / CDbl(txt_dcwinodds.Text) + 1 / CDbl(txt_dcdrawodds.Text))
+        Dim doubleChanceReturn As Double = totalStake * CDbl(txt_dcodds.Text)
+        Dim splitReturn As Double = winStake * CDbl(txt_dcwinodds.Text)
+
+        txt_dcstake.Text = FormatNumber(totalStake, 2)
+        txt_dcreturn.Text = FormatNumber(doubleChanceReturn, 2)
+        txt_dcwinstake.Text = FormatNumber(winStake, 2)
+        txt_dcdrawstake.Text = FormatNumber(totalStake - winStake, 2)
+        txt_dcwinreturn.Text = FormatNumber(splitReturn, 2)
+        txt_dcdrawreturn.Text = FormatNumber(splitReturn, 2)
+
+        Label41.Text = "Splitting the stake between the win and the draw returns more than the double chance."
+        Label41.Visible = Round(splitReturn, 2) > Round(doubleChanceReturn, 2)
+        GroupBox5.Visible = True
+    End Sub
+
+
+    ''' <summary>
     ''' Returns every choice of numberOfItems entries from numberList, in list order, as
     ''' comma-separated strings. For items 1,2,3 choosing 2 it returns "1,2", "1,3", "2,3". Bad
     ''' counts show a message and return an empty list.
