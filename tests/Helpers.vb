@@ -13,6 +13,20 @@ Imports Xunit
 Module Helpers
     Public ReadOnly Folder As String = Application.StartupPath & "/"
 
+    Public Function Mono(ByVal folder As String, ByVal arguments As String, Optional ByVal proxy As String = Nothing) As Process
+        Dim start As New ProcessStartInfo("mono", arguments) With {.WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("MONO_IOMAP") = "all"
+        If proxy IsNot Nothing Then start.EnvironmentVariables("http_proxy") = proxy
+        Return Process.Start(start)
+    End Function
+
+    ''' <summary>Starts the update server stand-in on the folder served and gives its address as proxy.</summary>
+    Public Function StartUpdateServer(ByVal served As String, ByRef proxy As String) As Process
+        Dim server As Process = Mono(Folder, "UpdateServer.exe """ & served & """ 0")
+        proxy = "http://127.0.0.1:" & server.StandardOutput.ReadLine().Split(" "c).Last()
+        Return server
+    End Function
+
     Public Sub OnNewThread(ByVal test As Action)
         Dim failure As Exception = Nothing
         Dim worker As New Thread(Sub()
@@ -20,6 +34,10 @@ Module Helpers
                                          test()
                                      Catch ex As Exception
                                          failure = ex
+                                     Finally
+                                         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                             open.Dispose()
+                                         Next
                                      End Try
                                  End Sub)
         worker.SetApartmentState(ApartmentState.STA)
@@ -30,18 +48,20 @@ Module Helpers
 
     ''' <summary>
     ''' Answers the modal windows that the next steps open: a message box is closed and its text
-    ''' kept in the list returned; any other modal form is handed to answer, which closes it.
+    ''' kept in the list returned; any other modal form is handed once to answer, which closes it.
     ''' </summary>
     Public Function AnswerDialogs(Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
         Dim messages As New List(Of String)
+        Dim answered As New HashSet(Of Form)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If open.GetType().Name = "MessageBoxForm" Then
                                            messages.Add(open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(open))
                                            open.Close()
-                                       ElseIf open.Modal AndAlso answer IsNot Nothing Then
-                                           answer(open)
+                                       ElseIf open.Modal AndAlso answer IsNot Nothing AndAlso answered.Add(open) Then
+                                           ' Posted, so that this tick ends first: Mono does not tick a timer again while its handler runs.
+                                           open.BeginInvoke(Sub() answer(open))
                                        End If
                                    Next
                                End Sub

@@ -2,13 +2,6 @@ Imports System.IO
 
 Public Class LoaderTests
 
-    Private Shared Function Mono(ByVal folder As String, ByVal arguments As String, ByVal proxy As String) As Process
-        Dim start As New ProcessStartInfo("mono", arguments) With {.WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True}
-        start.EnvironmentVariables("MONO_IOMAP") = "all"
-        If proxy IsNot Nothing Then start.EnvironmentVariables("http_proxy") = proxy
-        Return Process.Start(start)
-    End Function
-
     <Fact>
     Public Sub LoaderSwapsInTheServedUpdate()
         Dim install As String = Path.Combine(Path.GetTempPath(), "calravan-loader-" & Guid.NewGuid().ToString("N"))
@@ -24,10 +17,10 @@ Public Class LoaderTests
         ' The served calravan.exe, which the loader starts at the end, is a program that exits at once.
         File.Copy(Folder & "UpdateServer.exe", Path.Combine(served, "appupdates/calravan.exe"))
 
-        Dim server As Process = Mono(Folder, "UpdateServer.exe """ & served & """ 0", Nothing)
+        Dim proxy As String = Nothing
+        Dim server As Process = StartUpdateServer(served, proxy)
         Try
-            Dim port As String = server.StandardOutput.ReadLine().Split(" "c).Last()
-            Dim loader As Process = Mono(install, "CalraVanLoader.exe", "http://127.0.0.1:" & port)
+            Dim loader As Process = Mono(install, "CalraVanLoader.exe", proxy)
             Assert.True(loader.WaitForExit(60000))
         Finally
             server.Kill()

@@ -17,6 +17,7 @@ Public Class Login
             My.Computer.Network.DownloadFile("http://www.matchdata-vendor.example/users/" & UsernameTextBox.Text & ".enc", Application.StartupPath & "\" & UsernameTextBox.Text & ".enc")
         Catch ex As Exception
             If ex.Message.Contains("404") Then
+                removetrialfile()
                 MsgBox("Username or Password Incorrect", MsgBoxStyle.Critical)
                 Exit Sub
             End If
