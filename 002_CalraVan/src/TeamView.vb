@@ -56,9 +56,9 @@ Public Class TeamView
         End While
         reader.Close()
 
-        ' The flag is looked up by resource name. A Flag value with no matching resource gives
-        ' Nothing, which leaves the box empty.
-        lgeflag.Image = My.Resources.ResourceManager.GetObject(teamlge)
+        ' The flag is looked up by resource name. A Flag value with no matching resource, or a team
+        ' with no Teams row, gives Nothing, which leaves the box empty.
+        lgeflag.Image = My.Resources.ResourceManager.GetObject(If(teamlge, ""))
 
         ' shorten text for international matches
         If InStr(lge, "International") > 0 Then lge = "International Team"
