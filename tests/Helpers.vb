@@ -35,8 +35,11 @@ Module Helpers
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
-                                         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                             open.Dispose()
+                                         ' Left to the finalizer at exit, a form's controls fail in GDI+: dispose of the open forms
+                                         ' and of the default instances, which include the closed dialogs.
+                                         Dim forms As Object = CalraVan.My.MyProject.Forms
+                                         For Each open As Form In Application.OpenForms.Cast(Of Form)().Concat(forms.GetType().GetFields().Select(Function(f) TryCast(f.GetValue(forms), Form))).ToList()
+                                             If open IsNot Nothing Then open.Dispose()
                                          Next
                                      End Try
                                  End Sub)
