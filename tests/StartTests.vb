@@ -5,7 +5,10 @@ Public Class StartTests
         OnNewThread(Sub()
                         NewDatabase()
                         Dim version As String = GetType(CalraVan.Form1).Assembly.GetName().Version.ToString()
-                        Dim splash As New CalraVan.SplashScreen1
+                        ' The splash screen that the program's start makes.
+                        Dim start As New CalraVan.My.MyApplication()
+                        GetType(CalraVan.My.MyApplication).GetMethod("OnCreateSplashScreen", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(start, Nothing)
+                        Dim splash As CalraVan.SplashScreen1 = start.SplashScreen
                         splash.Show()
                         Assert.Equal(version, splash.lbl_version.Text)
 
