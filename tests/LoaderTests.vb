@@ -4,8 +4,8 @@ Public Class LoaderTests
 
     ''' <summary>
     ''' A folder with the loader, a calravan.exe of these bytes and a CalraVan.accdb. Each calravan.exe
-    ''' that a test gives, which the loader starts at the end, is the update server stand-in, a program
-    ''' that exits at once without arguments; a byte added at its end makes another version of it.
+    ''' installed here is the update server stand-in, a program that exits at once without arguments;
+    ''' a byte added at its end makes another version of it.
     ''' </summary>
     Private Shared Function NewInstall(ByVal calravan() As Byte) As String
         Dim install As String = Path.Combine(Path.GetTempPath(), "calravan-loader-" & Guid.NewGuid().ToString("N")) & "/"
@@ -23,15 +23,30 @@ Public Class LoaderTests
         Assert.True(Mono(install, "CalraVanLoader.exe", proxy).WaitForExit(60000))
     End Sub
 
+    ''' <summary>The process that runs the calravan.exe of the install folder, as the loader names it.</summary>
+    Private Shared Function Calravan(ByVal install As String) As Process
+        For Each running As String In Directory.GetDirectories("/proc")
+            Try
+                If File.ReadAllText(running & "/cmdline").Contains(install.TrimEnd("/"c) & "\calravan.exe") Then Return Process.GetProcessById(CInt(Path.GetFileName(running)))
+            Catch ex As IOException
+            End Try
+        Next
+        Return Nothing
+    End Function
+
     <Fact>
-    Public Sub LoaderSwapsInTheServedUpdate()
-        Dim installed() As Byte = File.ReadAllBytes(Folder & "calravan.exe")
+    Public Sub LoaderSwapsInTheServedUpdateAndStartsIt()
+        Dim installed() As Byte = File.ReadAllBytes(Folder & "UpdateServer.exe")
         Dim install As String = NewInstall(installed)
+        File.Copy(Folder & "CalraVan.sql", install & "CalraVan.sql")
+        File.WriteAllText(install & "installedversion.txt", "0.90.5.0")
         Dim served As String = install & "served/appupdates/"
         Directory.CreateDirectory(served)
-        File.WriteAllText(served & "latestversion.txt", "0.90.5.2")
-        File.WriteAllText(served & "CalraVan.accdb", "served database")
-        File.Copy(Folder & "UpdateServer.exe", served & "calravan.exe")
+        Dim version As String = Reflection.AssemblyName.GetAssemblyName(Folder & "calravan.exe").Version.ToString()
+        File.WriteAllText(served & "latestversion.txt", version)
+        NewDatabase()
+        File.Copy(Folder & "CalraVan.accdb", served & "CalraVan.accdb")
+        File.Copy(Folder & "calravan.exe", served & "calravan.exe")
 
         Dim proxy As String = Nothing
         Dim server As Process = StartUpdateServer(install & "served", proxy)
@@ -43,8 +58,22 @@ Public Class LoaderTests
 
         Assert.Equal(File.ReadAllBytes(served & "calravan.exe"), File.ReadAllBytes(install & "calravan.exe"))
         Assert.Equal(installed, File.ReadAllBytes(install & "calravan.old"))
-        Assert.Equal("served database", File.ReadAllText(install & "CalraVan.accdb"))
+        Assert.Equal(File.ReadAllBytes(served & "CalraVan.accdb"), File.ReadAllBytes(install & "CalraVan.accdb"))
         Assert.Equal("installed database", File.ReadAllText(install & "CalraVan.accdb-old"))
+
+        ' The calravan that the loader started writes its version to installedversion.txt as its main window loads.
+        Dim written As String = ""
+        For wait As Integer = 1 To 120
+            Try
+                written = File.ReadAllText(install & "installedversion.txt")
+            Catch ex As IOException
+            End Try
+            If written = version Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Dim started As Process = Calravan(install)
+        If started IsNot Nothing Then started.Kill()
+        Assert.Equal(version, written)
         Directory.Delete(install, True)
     End Sub
 
