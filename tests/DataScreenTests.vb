@@ -3,7 +3,8 @@ Public Class DataScreenTests
     ''' <summary>
     ''' Six Premier League teams: Arsenal won 3-0 at home five times, rated 10 above their visitors;
     ''' Wigan lost 3-1 away five times, rated 5 below their hosts. On 10 September 2011 Arsenal meet
-    ''' Wigan and Bolton meet Stoke; on 3 September there was a Scottish result too.
+    ''' Wigan and Bolton meet Stoke; on 3 September there was a Scottish result too. On 11 September two
+    ''' Championship fixtures follow: Fulham against Hull, then Nott'm Forest against Leeds, who has no Teams row.
     ''' </summary>
     Private Shared Sub NewLeague()
         Dim matches As New List(Of String)
@@ -13,10 +14,10 @@ Public Class DataScreenTests
         Next
         matches.Add("(20110903, 'Celtic', 'Rangers', 70, 68, 2, 1, 'L', 'SC0')")
         NewDatabase("INSERT INTO Matches (MatchDate, HomeTeam, AwayTeam, HomeRating, AwayRating, HomeGoals, AwayGoals, MatchType, Competition) VALUES " & String.Join(", ", matches),
-                    "INSERT INTO Fixtures (MatchDate, HomeTeam, AwayTeam, Competition) VALUES (20110910, 'Arsenal', 'Wigan', 'E0'), (20110910, 'Bolton', 'Stoke', 'E0')",
+                    "INSERT INTO Fixtures (MatchDate, HomeTeam, AwayTeam, Competition) VALUES (20110910, 'Arsenal', 'Wigan', 'E0'), (20110910, 'Bolton', 'Stoke', 'E0'), (20110911, 'Fulham', 'Hull', 'E1'), (20110911, 'Nott''m Forest', 'Leeds', 'E1')",
                     "INSERT INTO Teams (TeamName, Rating, League, HomeWinStreak, AllWinStreak, AwayLossStreak, AllLossStreak, HomeStats, AwayStats) VALUES " &
                     "('Arsenal', 70, 'E0', 5, 6, 0, 0, '10//6//2//2//18//9//5', '10//5//2//3//14//10//4'), ('Wigan', 55, 'E0', 0, 0, 4, 4, '10//3//3//4//12//13//5', '10//1//3//6//7//20//6'), " &
-                    "('Bolton', 60, 'E0', 0, 0, 0, 0, NULL, NULL), ('Stoke', 58, 'E0', 0, 0, 0, 0, NULL, NULL), ('Fulham', 60, 'E0', 0, 0, 0, 0, NULL, NULL), ('Hull', 60, 'E0', 0, 0, 0, 0, NULL, NULL)")
+                    "('Bolton', 60, 'E0', 0, 0, 0, 0, NULL, NULL), ('Stoke', 58, 'E0', 0, 0, 0, 0, NULL, NULL), ('Fulham', 60, 'E0', 0, 0, 0, 0, NULL, NULL), ('Hull', 60, 'E0', 0, 0, 0, 0, NULL, NULL), ('Nott''m Forest', 62, 'E1', 0, 0, 0, 0, NULL, NULL)")
     End Sub
 
     ''' <summary>Raises one of a grid's cell events as a click or the mouse would.</summary>
@@ -60,6 +61,11 @@ Public Class DataScreenTests
 
                         RaiseCellEvent(view.DataGridView1, "OnCellContentClick", 3, 0)
                         Assert.Equal("Arsenal", OpenTeamView().lbl_teamName.Text)
+
+                        ' A name keeps its apostrophe, and a team with no Teams row has no rating, not the previous fixture's.
+                        view.DateTimePicker1.Value = New Date(2011, 9, 11)
+                        row = view.DataGridView1.Rows(1)
+                        Assert.Equal({"Nott'm Forest", "62", "Leeds", ""}, {row.Cells("Home").Value, row.Cells("HRat").Value, row.Cells("Away").Value, row.Cells("ARat").Value})
                     End Sub)
     End Sub
 
@@ -86,7 +92,7 @@ Public Class DataScreenTests
 
                         rows(1).Cells("Check").Value = True
                         view.Button2.PerformClick()
-                        Assert.Equal({"Arsenal,0", "Bolton,1"}, Query("SELECT HomeTeam, Checker FROM Fixtures ORDER BY ID"))
+                        Assert.Equal({"Arsenal,0", "Bolton,1"}, Query("SELECT HomeTeam, Checker FROM Fixtures WHERE MatchDate = 20110910 ORDER BY ID"))
                         view.Button4.PerformClick()
                         Assert.Equal({False, True}, {rows(0).Visible, rows(1).Visible})
                         Assert.Equal("Show All Matches", view.Button4.Text)
@@ -120,6 +126,17 @@ Public Class DataScreenTests
                         Dim wigan As DataGridViewRow = table("Wigan")
                         Assert.Equal({"5", "5", "5", "15", "-10", "0", "0"}, {"AwayP", "AwayL", "AwayF", "AwayA", "GD", "Points", "ProjPoints"}.Select(Function(c) CStr(wigan.Cells(c).Value)))
                         Assert.Equal({"1st", "2nd", "3rd", "4th", "5th", "6th"}, table.Values.Select(Function(r) CStr(r.Cells("PredictedFinish").Value)).OrderBy(Function(p) p))
+                        ' Pos follows the points: Arsenal 15, Fulham 9, Hull 6.
+                        Assert.Equal({"1", "2", "3"}, {"Arsenal", "Fulham", "Hull"}.Select(Function(t) CStr(table(t).Cells("Pos").Value)))
+                        ' A header click compares percentages as numbers (60% above 0%) and leaves team names to the grid.
+                        Dim compare = Function(column As String, first As String, second As String)
+                                          Dim args As New DataGridViewSortCompareEventArgs(view.lgeView.Columns(column), table(first).Cells(column).Value, table(second).Cells(column).Value, table(first).Index, table(second).Index)
+                                          GetType(DataGridView).GetMethod("OnSortCompare", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view.lgeView, {args})
+                                          Return args
+                                      End Function
+                        Dim percentages As DataGridViewSortCompareEventArgs = compare("TotalPerc", "Fulham", "Wigan")
+                        Assert.Equal({True, 1}, {percentages.Handled, percentages.SortResult})
+                        Assert.False(compare("Team", "Arsenal", "Wigan").Handled)
                         Assert.Equal({"100.00%", "0.00%", "100.00%", "3.00"}, {view.lbl_lghmewin.Text, view.lbl_lgeawwin.Text, view.lbl_overs25.Text, view.lbl_HGpG.Text})
 
                         RaiseCellEvent(view.lgeView, "OnCellContentClick", 1, arsenal.Index)

@@ -29,7 +29,13 @@ Public Class DatabaseTests
                         File.Copy(Folder & "CalraVan.accdb", Folder & "CalraVan.accdb-old")
                         File.WriteAllText(Folder & "CalraVan.accdb", "not a database")
                         Dim messages As List(Of String) = AnswerDialogs()
+                        ' The load stops after the recovery instead of reading the closed connection.
+                        Dim errors As New List(Of Exception)
+                        Dim onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
+                        AddHandler Application.ThreadException, onError
                         StartMainWindow()
+                        RemoveHandler Application.ThreadException, onError
+                        Assert.Empty(errors)
                         Assert.Equal("not a database", File.ReadAllText(Folder & "CalraVan.corrupt"))
                         Assert.False(File.Exists(Folder & "CalraVan.accdb-old"))
                         Assert.Equal(22, Query("SELECT * FROM Competitions").Count)

@@ -21,13 +21,13 @@ Public Class StakeSaverTests
                         Next
                         calculator.Button1.PerformClick()
                         ' Fourfolds return 60, 45, 36, 30 and 22.5, the fivefold 90. Each fourfold gets
-                        ' round(10 x (5% + 0.05) / 22.5) = 0.04, leaving 10 - 5 x 0.04 = 9.80 on the fivefold.
-                        Assert.Equal("0.04", calculator.txt_ufoldstake.Text)
-                        Assert.Equal("9.80", calculator.txt_topfoldstk.Text)
-                        Assert.Equal("0.86", calculator.min_retn.Text)
-                        Assert.Equal("2.36", calculator.max_retn.Text)
-                        Assert.Equal("1.51", calculator.avg_retn.Text)
-                        Assert.Equal("889.54", calculator.all_retn.Text)
+                        ' round(10 x 5.05% / 22.5) = 0.02, leaving 10 - 5 x 0.02 = 9.90 on the fivefold.
+                        Assert.Equal("0.02", calculator.txt_ufoldstake.Text)
+                        Assert.Equal("9.90", calculator.txt_topfoldstk.Text)
+                        Assert.Equal("0.43", calculator.min_retn.Text)
+                        Assert.Equal("1.18", calculator.max_retn.Text)
+                        Assert.Equal("0.75", calculator.avg_retn.Text)
+                        Assert.Equal("894.77", calculator.all_retn.Text)
                         Assert.Equal("4-Fold Stake", calculator.lbl_underfoldstake.Text)
                         Assert.True(calculator.GroupBox2.Visible)
                     End Sub)

@@ -13,6 +13,10 @@ Public Class FixtureView
         Me.Dispose()
     End Sub
 
+    Private Sub FixtureView_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        con.Close()
+    End Sub
+
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
 
         ' The grid and controls are hidden and DoEvents lets the "Preparing" panel paint before
@@ -174,9 +178,6 @@ Public Class FixtureView
 
                     selectedappend = homerow(3)
 
-                    homerow(1) = Replace(homerow(1), "'", "")
-                    homerow(0) = Replace(homerow(0), "'", "")
-
                     ' Setting compindex past the upper bound ends the search after the first
                     ' match. When nothing matches, flagimage keeps its earlier value.
                     For compindex = 0 To UBound(Form1.competitionlist)
@@ -187,12 +188,18 @@ Public Class FixtureView
                         End If
                     Next
 
+                    ' A team with no Teams row gets no rating, streaks or stats, not the previous
+                    ' fixture's.
+                    getratingh = 0
+                    getratinga = 0
+                    hydstr = Nothing
+                    aydstr = Nothing
+                    ReDim ahws(1), ahls(1), homews(1), homels(1), awayws(1), awayls(1)
+
                     selcommand = New OleDbCommand("SELECT * FROM Teams WHERE TeamName = ?", con)
                     selcommand.Parameters.AddWithValue("?", homerow(0))
                     rec = selcommand.ExecuteReader
 
-                    ' When no Teams row matches, the rating, streaks and stats keep the values of
-                    ' the previous fixture, because none of them is reset for each fixture.
                     Do While rec.Read
                         getratingh = rec("Rating")
                         ahls(0) = rec("AllLossStreak")

@@ -88,7 +88,9 @@ Public Class Form1
                     MsgBox("Your CalraVan database appears to be corrupted, and no backup is available. Please download CalraVan from http://www.vendor.example/setup.exe and reinstall.")
                     Application.Exit()
                 End If
+                Exit Sub
             End If
+            Throw
 
         End Try
         Dim cmdcomps As New OleDb.OleDbCommand("SELECT * FROM Competitions ORDER BY SortOrder ASC", con)

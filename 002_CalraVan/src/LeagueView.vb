@@ -582,12 +582,12 @@ Public Class LeagueView
     End Function
 
     ''' <summary>
-    ''' Every comparison is handled here, so the grid's own comparison is never used, and for column
-    ''' 0 SortResult stays 0. Pos is filled only by this renumbering loop.
+    ''' Every comparison but the Team column's is handled here, and for column 0 SortResult stays 0.
+    ''' The percentage columns (2.5+ and WR%) are compared without their "%".
     ''' </summary>
     Private Sub DataGridView1_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles lgeView.SortCompare
-        If e.Column.Index <> 0 Then
-            If e.Column.Index <> 21 Then
+        If e.Column.Index > 1 Then
+            If e.Column.Index <> 8 And e.Column.Index <> 15 And e.Column.Index <> 22 And e.Column.Index <> 24 Then
                 e.SortResult = UncastedIntegerCompare(lgeView.Rows(e.RowIndex1).Cells(e.Column.Index).Value, lgeView.Rows(e.RowIndex2).Cells(e.Column.Index).Value)
             Else
                 e.SortResult = UncastedIntegerCompare(Replace(lgeView.Rows(e.RowIndex1).Cells(e.Column.Index).Value, "%", ""), Replace(lgeView.Rows(e.RowIndex2).Cells(e.Column.Index).Value, "%", ""))
@@ -598,7 +598,13 @@ Public Class LeagueView
                 e.Handled = True
             End If
         End If
-        e.Handled = True
+        e.Handled = e.Column.Index <> 1
+    End Sub
+
+    ''' <summary>
+    ''' Pos is filled only by this renumbering loop, once the rows stand in their sorted order.
+    ''' </summary>
+    Private Sub lgeView_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles lgeView.Sorted
         If lgeView.Rows.Count > 0 Then
             Dim rowIndex As Integer
             For rowIndex = 0 To lgeView.RowCount - 1
@@ -642,6 +648,10 @@ Public Class LeagueView
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
+    End Sub
+
+    Private Sub LeagueView_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        con.Close()
     End Sub
 
     Private Sub lgeView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lgeView.CellContentClick

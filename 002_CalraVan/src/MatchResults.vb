@@ -9,6 +9,10 @@ Public Class MatchResults
         Me.Dispose()
     End Sub
 
+    Private Sub MatchResults_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        con.Close()
+    End Sub
+
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
         DataGridView1.Visible = False
         pnl_delay.Visible = True

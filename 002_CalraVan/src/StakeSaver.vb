@@ -220,7 +220,7 @@ Partial Public Class StakeSaver
             If txt_maxst.Text <> "" Then
                 'excel equvalent =ROUND(ROUND(F21*(($M21+0.05)/100),2)/$F$25,2) 
                 'round off to 2dp
-                underfoldmatricstake = Round(Convert.ToDouble(CDec(CDec(txt_maxst.Text) * ((CDec(txt_percent.Text) / 100) + 0.05))) / min, 2, MidpointRounding.AwayFromZero)
+                underfoldmatricstake = Round(Convert.ToDouble(CDec(CDec(txt_maxst.Text) * ((CDec(txt_percent.Text) + 0.05) / 100))) / min, 2, MidpointRounding.AwayFromZero)
                 'total underfold stake for top fold
                 ufstakefinal = underfoldmatricstake * s
 

@@ -15,6 +15,10 @@ Public Class TeamView
         Me.Dispose()
     End Sub
 
+    Private Sub TeamView_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        con.Close()
+    End Sub
+
     Private Sub TeamView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Every query below keys on this name. Rows whose team name differs in spelling or case
