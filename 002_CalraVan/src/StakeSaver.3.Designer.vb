@@ -1,4 +1,0 @@
-Partial Class StakeSaver
-    Inherits System.Windows.Forms.Form
-
-End Class
