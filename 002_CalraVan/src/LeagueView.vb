@@ -585,7 +585,7 @@ Public Class LeagueView
     ''' Every comparison but the Team column's is handled here, and for column 0 SortResult stays 0.
     ''' The percentage columns (2.5+ and WR%) are compared without their "%".
     ''' </summary>
-    Private Sub DataGridView1_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles lgeView.SortCompare
+    Private Sub lgeView_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles lgeView.SortCompare
         If e.Column.Index > 1 Then
             If e.Column.Index <> 8 And e.Column.Index <> 15 And e.Column.Index <> 22 And e.Column.Index <> 24 Then
                 e.SortResult = UncastedIntegerCompare(lgeView.Rows(e.RowIndex1).Cells(e.Column.Index).Value, lgeView.Rows(e.RowIndex2).Cells(e.Column.Index).Value)

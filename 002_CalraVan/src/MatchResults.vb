@@ -20,27 +20,21 @@ Public Class MatchResults
         ' DoEvents lets the "Preparing" panel paint before the query below blocks the UI thread.
         Application.DoEvents()
 
-        Dim gmStr As String = ""
-        Dim comm As New OleDbCommand
         Dim filter As String
         Dim compflag As String
         Dim compname As String
-        Dim config As String
-        Dim constr As String
-        Dim foundthing As OleDbDataReader
-        Dim jg As Integer
-        Dim gh As Integer
+        Dim provider As String
+        Dim datasource As String
+        Dim rec As OleDbDataReader
         Dim compout As String
 
         filter = ""
-        jg = 0
-        gh = 0
 
-        config = " Provider=Microsoft.Ace.OLEDB.12.0; Persist Security Info = False;"
-        constr = "Data Source = " & Application.StartupPath & "\CalraVan.accdb;" & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+        provider = " Provider=Microsoft.Ace.OLEDB.12.0; Persist Security Info = False;"
+        datasource = "Data Source = " & Application.StartupPath & "\CalraVan.accdb;" & "Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
         ' The connection is opened once and reused on each later date change.
         If con.State = ConnectionState.Closed Then
-            con.ConnectionString = config & constr
+            con.ConnectionString = provider & datasource
             con.Open()
         End If
         ' Month and day are padded to two digits so the value is an eight-digit yyyyMMdd number,
@@ -49,31 +43,29 @@ Public Class MatchResults
 
         DataGridView1.Rows.Clear()
 
-        Dim compstring As New OleDbCommand("SELECT f.*, c.CompetitionName, c.SearchString FROM Matches f, Competitions c WHERE f.MatchDate = " & filter & " AND c.SearchString = f.Competition ORDER BY c.SortOrder, f.HomeTeam ASC", con)
-        foundthing = compstring.ExecuteReader
-        While foundthing.Read
-            Dim xxx As Integer = 0
+        Dim selcommand As New OleDbCommand("SELECT f.*, c.CompetitionName, c.SearchString FROM Matches f, Competitions c WHERE f.MatchDate = " & filter & " AND c.SearchString = f.Competition ORDER BY c.SortOrder, f.HomeTeam ASC", con)
+        rec = selcommand.ExecuteReader
+        While rec.Read
+            Dim compindex As Integer = 0
             ' Rows arrive ordered by SortOrder, so each competition's rows are contiguous. The
             ' name and flag are looked up only when the competition changes. If no list entry
             ' matches, the previous name and flag are kept.
-            If compout <> foundthing.Item("SearchString") Then
-                While xxx < UBound(Form1.competitionlist) + 1
-                    If Form1.competitionlist(xxx) = foundthing.Item("SearchString") Then
-                        compflag = Form1.competitionflags(xxx)
-                        compname = Form1.competitionnames(xxx)
-                        xxx = 500
+            If compout <> rec.Item("SearchString") Then
+                While compindex < UBound(Form1.competitionlist) + 1
+                    If Form1.competitionlist(compindex) = rec.Item("SearchString") Then
+                        compflag = Form1.competitionflags(compindex)
+                        compname = Form1.competitionnames(compindex)
+                        compindex = 500
                     End If
-                    xxx = xxx + 1
+                    compindex = compindex + 1
                 End While
-                compout = foundthing.Item("SearchString")
+                compout = rec.Item("SearchString")
             End If
 
-            DataGridView1.Rows.Add(New Object() {compname, My.Resources.ResourceManager.GetObject(compflag), foundthing.Item("HomeTeam"), foundthing.Item("HomeGoals") & " - " & foundthing.Item("AwayGoals"), foundthing.Item("AwayTeam")})
+            DataGridView1.Rows.Add(New Object() {compname, My.Resources.ResourceManager.GetObject(compflag), rec.Item("HomeTeam"), rec.Item("HomeGoals") & " - " & rec.Item("AwayGoals"), rec.Item("AwayTeam")})
         End While
-        foundthing.Close()
+        rec.Close()
 
-        jg = 0
-        filter = DateTimePicker1.Value.ToString("yyyyMMdd")
         If DataGridView1.Rows.Count > 0 Then
             ' Clears the first-row selection the grid applies, so no result shows highlighted.
             DataGridView1.Rows(0).Selected = False
@@ -109,7 +101,7 @@ Public Class MatchResults
 
     End Sub
 
-    Private Sub FixtureView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatchResults_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Show()
         Me.Visible = True
         Application.DoEvents()
