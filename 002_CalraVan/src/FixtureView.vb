@@ -766,14 +766,14 @@ Public Class FixtureView
 
                 ' The two averages are summed: 2.00 + 1.60 = 3.60 is over 3.51 and turns green,
                 ' and a sum under 2.01 turns blue.
-                If Convert.ToDouble(CDec(DataGridView1.Rows(rowcounter).Cells("CAvF").Value) + CDec(DataGridView1.Rows(rowcounter).Cells("CAvA").Value)) > 3.51 Then
+                If CDec(DataGridView1.Rows(rowcounter).Cells("CAvF").Value) + CDec(DataGridView1.Rows(rowcounter).Cells("CAvA").Value) > 3.51 Then
 
                     DataGridView1.Rows(rowcounter).Cells("CAvF").Style.BackColor = System.Drawing.Color.LightGreen
                     DataGridView1.Rows(rowcounter).Cells("CAvA").Style.BackColor = System.Drawing.Color.LightGreen
 
                 End If
 
-                If Convert.ToDouble(CDec(DataGridView1.Rows(rowcounter).Cells("CAvF").Value) + CDec(DataGridView1.Rows(rowcounter).Cells("CAvA").Value)) < 2.01 Then
+                If CDec(DataGridView1.Rows(rowcounter).Cells("CAvF").Value) + CDec(DataGridView1.Rows(rowcounter).Cells("CAvA").Value) < 2.01 Then
                     DataGridView1.Rows(rowcounter).Cells("CAvF").Style.BackColor = System.Drawing.Color.LightBlue
                     DataGridView1.Rows(rowcounter).Cells("CAvA").Style.BackColor = System.Drawing.Color.LightBlue
 
@@ -788,10 +788,10 @@ Public Class FixtureView
                 ' green, while a ratio under 0.25 turns blue.
                 grc = stringed.Split(" "c)
 
-                If Convert.ToDouble(CDec(grc(0) / grc(2))) > 0.75 Then
+                If CDec(grc(0) / grc(2)) > 0.75 Then
                     DataGridView1.Rows(rowcounter).Cells("ScorePred").Style.BackColor = System.Drawing.Color.LightGreen
 
-                ElseIf Convert.ToDouble(CDec(grc(0) / grc(2))) < 0.25 Then
+                ElseIf CDec(grc(0) / grc(2)) < 0.25 Then
                     DataGridView1.Rows(rowcounter).Cells("ScorePred").Style.BackColor = System.Drawing.Color.LightBlue
 
                 End If
@@ -995,7 +995,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < -11.2 Then
+        ElseIf rating < -11.2 Then
 
             If goals > 0 Then
                 resultc = 8
@@ -1011,7 +1011,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < -7.5 Then
+        ElseIf rating < -7.5 Then
 
             If goals > 1 Then
                 resultc = 8
@@ -1030,7 +1030,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < -3.8 Then
+        ElseIf rating < -3.8 Then
 
             If goals > 2 Then
                 resultc = 8
@@ -1051,7 +1051,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < 0.1 Then
+        ElseIf rating < 0.1 Then
 
             If goals > 3 Then
                 resultc = 8
@@ -1074,7 +1074,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < 3.7 Then
+        ElseIf rating < 3.7 Then
 
             If goals > 3 Then
                 resultc = 8
@@ -1095,7 +1095,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < 7.5 Then
+        ElseIf rating < 7.5 Then
 
             If goals > 4 Then
                 resultc = 8
@@ -1116,7 +1116,7 @@ Public Class FixtureView
                 resultc = 0
             End If
 
-        ElseIf Convert.ToDouble(rating) < 11.2 Then
+        ElseIf rating < 11.2 Then
 
             If goals > 5 Then
                 resultc = 8

@@ -220,7 +220,7 @@ Partial Public Class StakeSaver
             If txt_maxst.Text <> "" Then
                 'excel equvalent =ROUND(ROUND(F21*(($M21+0.05)/100),2)/$F$25,2) 
                 'round off to 2dp
-                underfoldmatricstake = Round(Convert.ToDouble(CDec(CDec(txt_maxst.Text) * ((CDec(txt_percent.Text) + 0.05) / 100))) / min, 2, MidpointRounding.AwayFromZero)
+                underfoldmatricstake = Round(CDec(CDec(txt_maxst.Text) * ((CDec(txt_percent.Text) + 0.05) / 100)) / min, 2, MidpointRounding.AwayFromZero)
                 'total underfold stake for top fold
                 ufstakefinal = underfoldmatricstake * s
 
@@ -230,13 +230,13 @@ Partial Public Class StakeSaver
                 If ufstakefinal > (CDec(txt_maxst.Text) * 0.9) Then
                     coverwarn.Text = "At these odds, it is not possible to effectively save your stake. You would be better advised to just place a single accumulator bet."
                     'still able to show returns under accumulator bet
-                    txt_topfoldstk.Text = FormatNumber(CDec(txt_maxst.Text), 2).ToString
+                    txt_topfoldstk.Text = FormatNumber(CDec(txt_maxst.Text), 2)
                     'set underfold stake to 0.00
                     txt_ufoldstake.Text = "0.00"
 
                     'the remaining code would break since you can't calculate split stakes if only 1 line is distrbuted to
                     'your main bet, upper bound limit = 0?
-                    all_retn.Text = FormatNumber(CDec(txt_maxst.Text) * avg, 2).ToString
+                    all_retn.Text = FormatNumber(CDec(txt_maxst.Text) * avg, 2)
                     ' There are no underfold lines to report per-line returns for.
                     avg_retn.Text = "N/A"
                     min_retn.Text = "N/A"
@@ -244,7 +244,7 @@ Partial Public Class StakeSaver
                 Else
                     coverwarn.Text = ""
 
-                    txt_topfoldstk.Text = FormatNumber(CDec(txt_maxst.Text) - ufstakefinal, 2).ToString
+                    txt_topfoldstk.Text = FormatNumber(CDec(txt_maxst.Text) - ufstakefinal, 2)
 
                     'remaining ufold stake total
                     'eg it would not have a remainder of balance if only 1 combination was required for the bet
@@ -263,12 +263,12 @@ Partial Public Class StakeSaver
                     While counter2 <= UBound(stakex)
                         ' Each line's profit is rounded to 2dp before adding, so the total matches
                         ' the sum of the per-line figures.
-                        useMultiplier = CDec(useMultiplier) + Round(underfoldmatricstake * (stakex(counter2) - 1), 2, MidpointRounding.AwayFromZero)
+                        useMultiplier = useMultiplier + Round(underfoldmatricstake * (stakex(counter2) - 1), 2, MidpointRounding.AwayFromZero)
                         counter2 = counter2 + 1
                     End While
 
                     'top fold stake + the leftover underfold stake's returns
-                    all_retn.Text = FormatNumber((CDec(txt_topfoldstk.Text) * avg) + useMultiplier, 2).ToString
+                    all_retn.Text = FormatNumber((CDec(txt_topfoldstk.Text) * avg) + useMultiplier, 2)
                 End If
             End If
 

@@ -353,33 +353,33 @@ Public Class TeamView
             ' Thresholds are tested against the 2-decimal text, so 1.995 rounds to 2.00 and turns
             ' green. The green and red ranges never overlap. Values between them keep the default
             ' colours.
-            If Convert.ToDouble(CDec(txt_HomePPG.Text)) > 1.99 Then
+            If CDec(txt_HomePPG.Text) > 1.99 Then
                 txt_HomePPG.BackColor = Color.LightGreen
             End If
             ' For conceded per game, low is good, so the ranges are the reverse of the points and
             ' scored boxes.
-            If Convert.ToDouble(CDec(txt_HomeCPG.Text)) < 1.01 Then
+            If CDec(txt_HomeCPG.Text) < 1.01 Then
                 txt_HomeCPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(txt_HomeSPG.Text)) > 1.99 Then
+            If CDec(txt_HomeSPG.Text) > 1.99 Then
                 txt_HomeSPG.BackColor = Color.LightGreen
             End If
             ' The % sign is stripped before parsing. Failing to score in under 14.99% of games is
             ' green, and over 50% is red.
-            If Convert.ToDouble(CDec(Replace(txt_homeFailed.Text, "%", ""))) < 14.99 Then
+            If CDec(Replace(txt_homeFailed.Text, "%", "")) < 14.99 Then
                 txt_homeFailed.BackColor = Color.LightGreen
             End If
 
 
-            If Convert.ToDouble(CDec(txt_HomePPG.Text)) < 1.01 Then
+            If CDec(txt_HomePPG.Text) < 1.01 Then
                 txt_HomePPG.BackColor = Color.Red
                 txt_HomePPG.ForeColor = Color.White
             End If
-            If Convert.ToDouble(CDec(txt_HomeCPG.Text)) > 1.99 Then
+            If CDec(txt_HomeCPG.Text) > 1.99 Then
                 txt_HomeCPG.BackColor = Color.Red
                 txt_HomeCPG.ForeColor = Color.White
             End If
-            If Convert.ToDouble(CDec(txt_HomeSPG.Text)) < 0.95 Then
+            If CDec(txt_HomeSPG.Text) < 0.95 Then
                 txt_HomeSPG.BackColor = Color.Red
                 txt_HomeSPG.ForeColor = Color.White
             End If
@@ -401,29 +401,29 @@ Public Class TeamView
             txt_AwaySPG.Text = FormatNumber((AwayScored / AwayGames), 2)
 
 
-            If Convert.ToDouble(CDec(txt_AwayPPG.Text)) > 1.99 Then
+            If CDec(txt_AwayPPG.Text) > 1.99 Then
                 txt_AwayPPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(txt_AwayCPG.Text)) < 1.01 Then
+            If CDec(txt_AwayCPG.Text) < 1.01 Then
                 txt_AwayCPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(txt_AwaySPG.Text)) > 1.99 Then
+            If CDec(txt_AwaySPG.Text) > 1.99 Then
                 txt_AwaySPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(Replace(txt_awayFailed.Text, "%", ""))) < 14.99 Then
+            If CDec(Replace(txt_awayFailed.Text, "%", "")) < 14.99 Then
                 txt_awayFailed.BackColor = Color.LightGreen
             End If
 
 
-            If Convert.ToDouble(CDec(txt_AwayPPG.Text)) < 1.01 Then
+            If CDec(txt_AwayPPG.Text) < 1.01 Then
                 txt_AwayPPG.BackColor = Color.Red
                 txt_AwayPPG.ForeColor = Color.White
             End If
-            If Convert.ToDouble(CDec(txt_AwayCPG.Text)) > 1.99 Then
+            If CDec(txt_AwayCPG.Text) > 1.99 Then
                 txt_AwayCPG.BackColor = Color.Red
                 txt_AwayCPG.ForeColor = Color.White
             End If
-            If Convert.ToDouble(CDec(txt_AwaySPG.Text)) < 0.95 Then
+            If CDec(txt_AwaySPG.Text) < 0.95 Then
                 txt_AwaySPG.BackColor = Color.Red
                 txt_AwaySPG.ForeColor = Color.White
             End If
@@ -444,29 +444,29 @@ Public Class TeamView
             txt_AllCPG.Text = FormatNumber(((HomeConceded + AwayConceded) / AllGames), 2)
             txt_AllSPG.Text = FormatNumber(((HomeScored + AwayScored) / AllGames), 2)
 
-            If Convert.ToDouble(CDec(txt_AllPPG.Text)) > 1.99 Then
+            If CDec(txt_AllPPG.Text) > 1.99 Then
                 txt_AllPPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(txt_AllCPG.Text)) < 1.01 Then
+            If CDec(txt_AllCPG.Text) < 1.01 Then
                 txt_AllCPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(txt_AllSPG.Text)) > 1.99 Then
+            If CDec(txt_AllSPG.Text) > 1.99 Then
                 txt_AllSPG.BackColor = Color.LightGreen
             End If
-            If Convert.ToDouble(CDec(Replace(txt_allFailed.Text, "%", ""))) < 14.99 Then
+            If CDec(Replace(txt_allFailed.Text, "%", "")) < 14.99 Then
                 txt_allFailed.BackColor = Color.LightGreen
             End If
 
 
-            If Convert.ToDouble(CDec(txt_AllPPG.Text)) < 1.01 Then
+            If CDec(txt_AllPPG.Text) < 1.01 Then
                 txt_AllPPG.BackColor = Color.Red
                 txt_AllPPG.ForeColor = Color.White
             End If
-            If Convert.ToDouble(CDec(txt_AllCPG.Text)) > 1.99 Then
+            If CDec(txt_AllCPG.Text) > 1.99 Then
                 txt_AllCPG.BackColor = Color.Red
                 txt_AllCPG.ForeColor = Color.White
             End If
-            If Convert.ToDouble(CDec(txt_AllSPG.Text)) < 0.95 Then
+            If CDec(txt_AllSPG.Text) < 0.95 Then
                 txt_AllSPG.BackColor = Color.Red
                 txt_AllSPG.ForeColor = Color.White
             End If
