@@ -24,36 +24,27 @@ Public Class LeagueView
         Dim i As Integer
         Dim idx As Integer
         Dim n As Integer
-        Dim cmdtwo As Data.OleDb.OleDbCommand
-        Dim activecomp As String = ""
-        cmdtwo = New OleDbCommand
         Dim findid As Integer
         Dim lgeInfo As String()
         Dim overallmatches As Integer
-        Dim nationstring As String
-        Dim healthcheck As Integer
-        Dim maxiterate As Integer
-        Dim combo As String
-        Dim connstring As String
+        Dim matchesfound As Integer
+        Dim compmatches As Integer
+        Dim datasource As String
+        Dim provider As String
         Dim newMatches As OleDbDataReader
-        Dim newComp As String
-        Dim rowpos As Integer
-        Dim holdpos As Integer
+        Dim matchteam As String
         Dim projmatches As Integer
         Dim currentpoints As Decimal
         Dim modcoeff As Decimal
 
-        nationstring = ""
-        rowpos = 0
-        connstring = " Provider=Microsoft.Ace.OLEDB.12.0; Persist Security Info = False;"
-        combo = "Data Source = " & Application.StartupPath & "\CalraVan.accdb;Jet OLEDB:Database Password=DB_PASSWORD;"
-        ' State 0 is ConnectionState.Closed, so the connection opens on the first selection and
-        ' stays open for later ones.
-        If con.State = 0 Then
-            con.ConnectionString = connstring & combo
+        provider = " Provider=Microsoft.Ace.OLEDB.12.0; Persist Security Info = False;"
+        datasource = "Data Source = " & Application.StartupPath & "\CalraVan.accdb;Jet OLEDB:Database Password=DB_PASSWORD;"
+        ' The connection opens on the first selection and stays open for later ones.
+        If con.State = ConnectionState.Closed Then
+            con.ConnectionString = provider & datasource
             con.Open()
         End If
-        Dim mdaters As OleDbDataReader
+        Dim rec As OleDbDataReader
         Dim inputcnt As Integer
         ' There is one row per team, rows 0 to 30, so at most 31 teams fit. Columns are 0 name;
         ' 1-4 home P/W/D/L; 5-8 away P/W/D/L; 9-12 total P/W/D/L; 14, 16 and 18 home, away and
@@ -62,9 +53,8 @@ Public Class LeagueView
         ' rewritten as percentages; 32 the combined percentage.
         Dim modstring(30, 33) As String
         inputcnt = 0
-        Dim sumCheck() As Integer
         Dim avgmodrating(30) As Decimal
-        maxiterate = 1
+        compmatches = 1
         Dim overcount(2) As Integer
 
         ' lgeInfo fields as used below: 0 is the key for both queries, 2 is the count that scales
@@ -75,8 +65,6 @@ Public Class LeagueView
         img_LeagueFlag.Image = My.Resources.ResourceManager.GetObject(lgeInfo(4))
         txt_LeagueName.Text = lgeInfo(3)
 
-        idx = 0
-        n = 0
         idx = 0
         ' Columns 1 to 30 start as "0" so the counters can be added to. Column 0 stays Nothing,
         ' which VB compares equal to "", and that is how the table loop later skips unused rows.
@@ -91,27 +79,26 @@ Public Class LeagueView
             idx = idx + 1
         Loop
 
-        maxiterate = lgeInfo(2)
-        healthcheck = 0
+        compmatches = lgeInfo(2)
+        matchesfound = 0
         inputcnt = 0
-        Dim mdetails As New OleDbCommand("SELECT * FROM Teams WHERE League = ?", con)
-        mdetails.Parameters.AddWithValue("@League", lgeInfo(0))
-        mdaters = mdetails.ExecuteReader
-        While mdaters.Read
-            modstring(inputcnt, 0) = CStr(mdaters(1))
-            avgmodrating(inputcnt) = CDec(mdaters(2))
+        Dim selcommand As New OleDbCommand("SELECT * FROM Teams WHERE League = ?", con)
+        selcommand.Parameters.AddWithValue("@League", lgeInfo(0))
+        rec = selcommand.ExecuteReader
+        While rec.Read
+            modstring(inputcnt, 0) = CStr(rec(1))
+            avgmodrating(inputcnt) = CDec(rec(2))
             inputcnt = inputcnt + 1
         End While
-        mdaters.Close()
-        ReDim sumCheck(1)
+        rec.Close()
         Dim c As Integer
         c = 0
         Dim highdec As Decimal
         Dim lowdec As Decimal
-        Dim counted As Integer
+        Dim scoredraws As Integer
         Dim goallessdraws As Integer
-        Dim hi As Integer
-        Dim lo As Integer
+        Dim homewins As Integer
+        Dim awaywins As Integer
         highdec = avgmodrating.Max
         ' lowdec becomes the smallest non-zero rating. While it is still 0 the current rating
         ' seeds it, and unused slots holding 0 are ignored after that.
@@ -127,33 +114,30 @@ Public Class LeagueView
         ' This widens the top of the scale so modcoeff stays below 1. For example, ratings from 60
         ' to 80 give 80 + 20 × 1.5 = 110, so coefficients run from about 0.55 to 0.73.
         highdec = highdec + ((highdec - lowdec) * 1.5)
-        mdetails = New OleDbCommand("SELECT * FROM Matches WHERE Competition = ?", con)
-        mdetails.Parameters.AddWithValue("@Competition", lgeInfo(0))
-        newMatches = mdetails.ExecuteReader
+        selcommand = New OleDbCommand("SELECT * FROM Matches WHERE Competition = ?", con)
+        selcommand.Parameters.AddWithValue("@Competition", lgeInfo(0))
+        newMatches = selcommand.ExecuteReader
         While newMatches.Read
 
-            healthcheck = 1
-            newComp = ""
-            newComp = CStr(newMatches(2))
+            matchesfound = 1
+            matchteam = CStr(newMatches(2))
             findid = -1
-            sumCheck(0) = -1
-            sumCheck(1) = -1
             overallmatches = overallmatches + 1
 
 
             ' League-wide tallies count every match, even when a side is missing from the Teams
             ' list.
             If newMatches("HomeGoals") > newMatches("AwayGoals") Then
-                hi = hi + 1
+                homewins = homewins + 1
             End If
 
             If newMatches("AwayGoals") > newMatches("HomeGoals") Then
-                lo = lo + 1
+                awaywins = awaywins + 1
             End If
 
             If newMatches("AwayGoals") = newMatches("HomeGoals") Then
                 If newMatches("HomeGoals") > 0 Then
-                    counted = counted + 1
+                    scoredraws = scoredraws + 1
                 Else
                     goallessdraws = goallessdraws + 1
                 End If
@@ -164,7 +148,7 @@ Public Class LeagueView
             ' first matching row wins.
             holdcount(0) = 0
             While Not holdcount(0) > UBound(modstring)
-                If modstring(holdcount(0), 0) = newComp Then
+                If modstring(holdcount(0), 0) = matchteam Then
                     findid = holdcount(0)
                     holdcount(0) = 600
                 End If
@@ -216,12 +200,11 @@ Public Class LeagueView
 
             End If
 
-            newComp = ""
-            newComp = CStr(newMatches(3))
+            matchteam = CStr(newMatches(3))
             findid = -1
             holdcount(0) = 0
             While Not holdcount(0) > UBound(modstring)
-                If modstring(holdcount(0), 0) = newComp Then
+                If modstring(holdcount(0), 0) = matchteam Then
                     findid = holdcount(0)
                     holdcount(0) = 600
                 End If
@@ -233,14 +216,14 @@ Public Class LeagueView
             ' points beyond its current total.
             If findid = -1 Then
                 findid = inputcnt
-                modstring(findid, 0) = newComp
-                mdetails = New OleDbCommand("SELECT * FROM Teams WHERE TeamName = ?", con)
-                mdetails.Parameters.AddWithValue("@TeamName", newComp)
-                mdaters = mdetails.ExecuteReader
-                While mdaters.Read
-                    avgmodrating(findid) = CDec(mdaters(2))
+                modstring(findid, 0) = matchteam
+                selcommand = New OleDbCommand("SELECT * FROM Teams WHERE TeamName = ?", con)
+                selcommand.Parameters.AddWithValue("@TeamName", matchteam)
+                rec = selcommand.ExecuteReader
+                While rec.Read
+                    avgmodrating(findid) = CDec(rec(2))
                 End While
-                mdaters.Close()
+                rec.Close()
                 inputcnt = inputcnt + 1
             End If
 
@@ -280,8 +263,7 @@ Public Class LeagueView
 
         ' With no match rows for the competition nothing below runs. The grid stays cleared and
         ' the statistics labels keep their previous text.
-        If healthcheck = 1 Then
-            i = 0
+        If matchesfound = 1 Then
             projmatches = 0
             i = 0
             Dim overgames As Integer
@@ -314,14 +296,13 @@ Public Class LeagueView
                     ' current rate, scaled by modcoeff, then added to current points. For example,
                     ' 10 home games at 2.00 and 9 away at 1.00 with modcoeff 0.7 give (6 × 2 + 7 ×
                     ' 1) × 0.7 = 13.3, plus points, rounded to a whole number.
-                    projmatches = CInt(inputcnt * maxiterate / 2)
+                    projmatches = CInt(inputcnt * compmatches / 2)
                     modcoeff = avgmodrating(i) / highdec
                     currentpoints = CInt(modstring(i, 19))
                     modstring(i, 20) = CStr((projmatches - CDbl(modstring(i, 1))) * CDbl(modstring(i, 14)) + (projmatches - CDbl(modstring(i, 5))) * CDbl(modstring(i, 16)))
                     modstring(i, 20) = CStr(CDbl(modstring(i, 20)) * modcoeff)
                     modstring(i, 20) = CStr(CDbl(modstring(i, 20)) + currentpoints)
                     modstring(i, 20) = FormatNumber(modstring(i, 20), 0)
-                    n = 0
                     n = 1
                     ' A team with no home or no away games divides 0 by 0. The resulting "NaN"
                     ' text is replaced with 0, or 0.00 in the points-per-game columns, so its
@@ -351,33 +332,33 @@ Public Class LeagueView
 
             If overallmatches > 0 Then
 
-                lbl_lghmewin.Text = FormatPercent(hi / overallmatches, 2)
-                lbl_lgeawwin.Text = FormatPercent(lo / overallmatches, 2)
-                lbl_lgesd.Text = FormatPercent(counted / overallmatches, 2)
+                lbl_lghmewin.Text = FormatPercent(homewins / overallmatches, 2)
+                lbl_lgeawwin.Text = FormatPercent(awaywins / overallmatches, 2)
+                lbl_lgesd.Text = FormatPercent(scoredraws / overallmatches, 2)
                 lbl_lge00draw.Text = FormatPercent(goallessdraws / overallmatches, 2)
 
                 ' The test works in percent and the displayed gap in fractions, so each benchmark
                 ' appears twice and both must change together. For example, 120 home wins in 240
                 ' matches is 50.00%, shown as +4.51% in green.
-                If (hi / overallmatches) * 100 - 45.49 > 0 Then
-                    lb_hwcom.Text = "+" & FormatPercent(hi / overallmatches - 0.4549, 2)
+                If (homewins / overallmatches) * 100 - 45.49 > 0 Then
+                    lb_hwcom.Text = "+" & FormatPercent(homewins / overallmatches - 0.4549, 2)
                     lb_hwcom.ForeColor = Color.DarkGreen
                 Else
-                    lb_hwcom.Text = (FormatPercent(hi / overallmatches - 0.4549, 2))
+                    lb_hwcom.Text = (FormatPercent(homewins / overallmatches - 0.4549, 2))
                     lb_hwcom.ForeColor = Color.DarkRed
                 End If
-                If (lo / overallmatches) * 100 - 29.61 > 0 Then
-                    lb_awcom.Text = "+" & FormatPercent((lo / overallmatches) - 0.2961, 2)
+                If (awaywins / overallmatches) * 100 - 29.61 > 0 Then
+                    lb_awcom.Text = "+" & FormatPercent((awaywins / overallmatches) - 0.2961, 2)
                     lb_awcom.ForeColor = Color.DarkGreen
                 Else
-                    lb_awcom.Text = (FormatPercent((lo / overallmatches) - 0.2961, 2))
+                    lb_awcom.Text = (FormatPercent((awaywins / overallmatches) - 0.2961, 2))
                     lb_awcom.ForeColor = Color.DarkRed
                 End If
-                If (counted / overallmatches) * 100 - 17.54 > 0 Then
-                    lb_sdcom.Text = "+" & FormatPercent((counted / overallmatches) - 0.1754, 2)
+                If (scoredraws / overallmatches) * 100 - 17.54 > 0 Then
+                    lb_sdcom.Text = "+" & FormatPercent((scoredraws / overallmatches) - 0.1754, 2)
                     lb_sdcom.ForeColor = Color.DarkGreen
                 Else
-                    lb_sdcom.Text = (FormatPercent((counted / overallmatches) - 0.1754, 2))
+                    lb_sdcom.Text = (FormatPercent((scoredraws / overallmatches) - 0.1754, 2))
                     lb_sdcom.ForeColor = Color.DarkRed
                 End If
                 If (goallessdraws / overallmatches) * 100 - 7.34 > 0 Then
@@ -389,40 +370,36 @@ Public Class LeagueView
                 End If
             End If
 
-            Dim totaltotPos As Integer
-            Dim totaltotGoals As Integer
-            Dim totalgoals As Integer
+            Dim totalHomeGames As Integer
+            Dim totalHomeGoals As Integer
+            Dim totalAwayGames As Integer
             Dim totalAwayGoals As Integer
-            Dim totalrawPer15 As Integer
-            Dim totalPoints As Integer
             i = 0
             While i < UBound(modstring) + 1
-                ' Unused rows hold "0" in these columns and add nothing. totaltotPos counts the
+                ' Unused rows hold "0" in these columns and add nothing. totalHomeGames counts the
                 ' home games of listed teams and is the divisor for the over rates below. It
                 ' equals overallmatches only when every home side was found.
-                totaltotPos = totaltotPos + modstring(i, 1)
-                totaltotGoals = totaltotGoals + modstring(i, 21)
-                totalgoals = totalgoals + modstring(i, 5)
+                totalHomeGames = totalHomeGames + modstring(i, 1)
+                totalHomeGoals = totalHomeGoals + modstring(i, 21)
+                totalAwayGames = totalAwayGames + modstring(i, 5)
                 totalAwayGoals = totalAwayGoals + modstring(i, 23)
-                totalrawPer15 = totalrawPer15 + (modstring(i, 2) * 3 + modstring(i, 3))
-                totalPoints = totalPoints + (modstring(i, 6) * 3 + modstring(i, 7))
                 i = i + 1
             End While
 
             Dim hgpgg As Decimal
-            hgpgg = CDec(FormatNumber(totaltotGoals / totaltotPos, 2))
+            hgpgg = CDec(FormatNumber(totalHomeGoals / totalHomeGames, 2))
             lbl_HGpG.Text = hgpgg
             Dim agpgg As Decimal
-            agpgg = CDec(FormatNumber(totalAwayGoals / totalgoals, 2))
+            agpgg = CDec(FormatNumber(totalAwayGoals / totalAwayGames, 2))
             lbl_AGpG.Text = agpgg
 
             Dim hppgg As Decimal
-            hppgg = CDec(FormatNumber((totaltotGoals + totalAwayGoals) / totaltotPos, 2))
+            hppgg = CDec(FormatNumber((totalHomeGoals + totalAwayGoals) / totalHomeGames, 2))
 
             Dim hbiasg As Decimal
             ' This is the ratio of home to away goals minus 1, and the division by overallmatches
             ' cancels. For example, 300 home and 240 away goals give 1.25, shown as +0.25.
-            hbiasg = (totaltotGoals / overallmatches) / (totalAwayGoals / overallmatches)
+            hbiasg = (totalHomeGoals / overallmatches) / (totalAwayGoals / overallmatches)
             If hbiasg = 0 Then
                 hbiasg = "0.00"
             Else
@@ -471,30 +448,30 @@ Public Class LeagueView
                 lb_caAvGpG.ForeColor = Color.DarkRed
             End If
 
-            lbl_overs15.Text = FormatNumber(((overcount(0) / totaltotPos) * 100), 2) & "%"
-            If ((overcount(0) / totaltotPos) * 100) - 75.66 > 0 Then
-                lb_cmO15.Text = "+" & FormatPercent((overcount(0) / totaltotPos) - 0.7566, 2)
+            lbl_overs15.Text = FormatNumber(((overcount(0) / totalHomeGames) * 100), 2) & "%"
+            If ((overcount(0) / totalHomeGames) * 100) - 75.66 > 0 Then
+                lb_cmO15.Text = "+" & FormatPercent((overcount(0) / totalHomeGames) - 0.7566, 2)
                 lb_cmO15.ForeColor = Color.DarkGreen
             Else
-                lb_cmO15.Text = (FormatPercent((overcount(0) / totaltotPos) - 0.7566, 2))
+                lb_cmO15.Text = (FormatPercent((overcount(0) / totalHomeGames) - 0.7566, 2))
                 lb_cmO15.ForeColor = Color.DarkRed
             End If
 
-            lbl_overs25.Text = FormatNumber(((overcount(1) / totaltotPos) * 100), 2) & "%"
-            If ((overcount(1) / totaltotPos) * 100) - 50.65 > 0 Then
-                lb_cmO25.Text = "+" & FormatPercent((overcount(1) / totaltotPos) - 0.5065, 2)
+            lbl_overs25.Text = FormatNumber(((overcount(1) / totalHomeGames) * 100), 2) & "%"
+            If ((overcount(1) / totalHomeGames) * 100) - 50.65 > 0 Then
+                lb_cmO25.Text = "+" & FormatPercent((overcount(1) / totalHomeGames) - 0.5065, 2)
                 lb_cmO25.ForeColor = Color.DarkGreen
             Else
-                lb_cmO25.Text = (FormatPercent((overcount(1) / totaltotPos) - 0.5065, 2))
+                lb_cmO25.Text = (FormatPercent((overcount(1) / totalHomeGames) - 0.5065, 2))
                 lb_cmO25.ForeColor = Color.DarkRed
             End If
 
-            lbl_overs35.Text = FormatNumber(((overcount(2) / totaltotPos) * 100), 2) & "%"
-            If ((overcount(2) / totaltotPos) * 100) - 28.69 > 0 Then
-                lb_cmO35.Text = "+" & FormatPercent((overcount(2) / totaltotPos) - 0.2869, 2)
+            lbl_overs35.Text = FormatNumber(((overcount(2) / totalHomeGames) * 100), 2) & "%"
+            If ((overcount(2) / totalHomeGames) * 100) - 28.69 > 0 Then
+                lb_cmO35.Text = "+" & FormatPercent((overcount(2) / totalHomeGames) - 0.2869, 2)
                 lb_cmO35.ForeColor = Color.DarkGreen
             Else
-                lb_cmO35.Text = (FormatPercent((overcount(2) / totaltotPos) - 0.2869, 2))
+                lb_cmO35.Text = (FormatPercent((overcount(2) / totalHomeGames) - 0.2869, 2))
                 lb_cmO35.ForeColor = Color.DarkRed
             End If
 
@@ -518,8 +495,6 @@ Public Class LeagueView
             If lgeView.Rows.Count > 0 Then
                 lgeView.Rows(0).Selected = False
             End If
-
-            holdpos = 0
 
             lgeView.Rows(0).Selected = False
         End If
