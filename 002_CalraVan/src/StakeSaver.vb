@@ -44,11 +44,11 @@ Partial Public Class StakeSaver
             lbl_topfoldstake.Text = CInt(cmb_selections.Text) & "-Fold Stake"
         End If
 
-        Dim dr(), min, max, stakex(), avg As Double
+        Dim lineodds(), min, max, underfoldodds(), avg As Double
         Dim davg As Double
         'Sets default value
-        ReDim dr(1000)
-        ReDim stakex(1000)
+        ReDim lineodds(1000)
+        ReDim underfoldodds(1000)
 
         ' The digit-per-character combination parsing below only holds for fewer than 10
         ' selections.
@@ -61,19 +61,17 @@ Partial Public Class StakeSaver
 
             Dim list As New List(Of Double)
             Dim count As Integer
-            Dim rand As New Random
             Dim cboxes As New List(Of Integer)
 
 
             'variables for looping through the combinations
             Dim testlist As List(Of String)
-            Dim currcombstirng As String
+            Dim currcombstring As String
 
             Dim indv, arrIndvLen, p As Integer
 
             Dim n, s As Integer
 
-            Dim strz As String = ""
             Dim underfoldmatricstake As Double
             Dim ufstakefinal As Double
 
@@ -162,52 +160,51 @@ Partial Public Class StakeSaver
                 indv = 0
                 p = 0
                 'loops through each combination item in the testList return array
-                For Each currcombstirng In testlist
+                For Each currcombstring In testlist
                     ' With the commas gone, each character is one selection number. This needs
                     ' single-digit selections, which the "< 10" check above ensures.
-                    currcombstirng = currcombstirng.Replace(",", "")
+                    currcombstring = currcombstring.Replace(",", "")
                     'stores length of current string being looped through
-                    arrIndvLen = currcombstirng.Length - 1
+                    arrIndvLen = currcombstring.Length - 1
 
                     'loop through each individual character and multiply each nth occurance toegther
                     'for example for a string 1234, the bet and occurance 1234 would equal a yankee which consists of six lines, the multiplication
                     'works like (1 * 2 * 3 = line 1), (1 * 2 * 4 = line 2), ..., (2 * 3 * 4 = line 6)
                     For indv = 0 To arrIndvLen
                         'store nth character value
-                        arridvals(indv) = currcombstirng(indv).ToString
-                        'if first loop of this current string then set the dr array value at count position the nth-1'th odds value held in nlist
+                        arridvals(indv) = currcombstring(indv).ToString
+                        'if first loop of this current string then set the lineodds array value at count position the nth-1'th odds value held in list
                         If indv = 0 Then
                             ' Selection numbers are 1-based, so subtract 1 to index the odds list.
-                            dr(p) = list(arridvals(indv) - 1)
+                            lineodds(p) = list(arridvals(indv) - 1)
                         Else    'multiply the nth character's odds together and also multiply with the previous characters odds together
-                            dr(p) = dr(p) * list(arridvals(indv) - 1)
+                            lineodds(p) = lineodds(p) * list(arridvals(indv) - 1)
                         End If
                     Next
 
-                    strz = strz + currcombstirng & " - " & FormatNumber(dr(p), 2) & vbNewLine
                     p = p + 1
 
                 Next
 
-                ' Trim dr to the lines actually filled, so Average, Min and Max below ignore the
+                ' Trim lineodds to the lines actually filled, so Average, Min and Max below ignore the
                 ' unused zero slots of the 1001-element array.
-                ReDim Preserve dr(testlist.Count - 1)
+                ReDim Preserve lineodds(testlist.Count - 1)
 
                 'Solve global variables
                 'set default values
                 If min = 0 Then
-                    stakex = dr
-                    ' The assignment above only shares dr's array. ReDim Preserve copies it into a
-                    ' new one, so the top-fold pass writing dr(0) leaves these saved underfold
+                    underfoldodds = lineodds
+                    ' The assignment above only shares the lineodds array. ReDim Preserve copies it
+                    ' into a new one, so the top-fold pass writing lineodds(0) leaves these saved underfold
                     ' returns intact.
-                    ReDim Preserve stakex(UBound(dr))
+                    ReDim Preserve underfoldodds(UBound(lineodds))
                 End If
                 'average returns
-                avg = dr.Average
+                avg = lineodds.Average
                 'maximum underfold stake calculations
-                If min = 0 Then min = dr.Min()
+                If min = 0 Then min = lineodds.Min()
                 'maximum topfold stake calculations
-                If max = 0 Then max = dr.Max()
+                If max = 0 Then max = lineodds.Max()
                 'maximum underfold counter
                 If n = 0 Then n = testlist.Count
                 'average stakes returned
@@ -256,19 +253,19 @@ Partial Public Class StakeSaver
                     max_retn.Text = FormatNumber((underfoldmatricstake * (max - 1)), 2)
 
                     ' Total return is the top-fold stake times the full accumulator odds, plus the
-                    ' profit of every underfold line from stakex.
+                    ' profit of every underfold line from underfoldodds.
                     Dim counter2 As Integer = 0
-                    Dim useMultiplier As Decimal = 0.0D
+                    Dim underfoldprofit As Decimal = 0.0D
 
-                    While counter2 <= UBound(stakex)
+                    While counter2 <= UBound(underfoldodds)
                         ' Each line's profit is rounded to 2dp before adding, so the total matches
                         ' the sum of the per-line figures.
-                        useMultiplier = useMultiplier + Round(underfoldmatricstake * (stakex(counter2) - 1), 2, MidpointRounding.AwayFromZero)
+                        underfoldprofit = underfoldprofit + Round(underfoldmatricstake * (underfoldodds(counter2) - 1), 2, MidpointRounding.AwayFromZero)
                         counter2 = counter2 + 1
                     End While
 
                     'top fold stake + the leftover underfold stake's returns
-                    all_retn.Text = FormatNumber((CDec(txt_topfoldstk.Text) * avg) + useMultiplier, 2)
+                    all_retn.Text = FormatNumber((CDec(txt_topfoldstk.Text) * avg) + underfoldprofit, 2)
                 End If
             End If
 
