@@ -30,8 +30,8 @@ Public Class FixtureView
 
         Dim flagimage As String
         Dim watched As Boolean
-        Dim selectedappend As Integer
-        Dim homerow() As String
+        Dim fixtureid As Integer
+        Dim fixture() As String
         Dim homeresult() As String
         Dim awayresult() As String
         Dim homegoaldiff() As String
@@ -39,14 +39,14 @@ Public Class FixtureView
         Dim homedateres() As String
         Dim awaydateres() As String
         Dim amom() As Boolean
-        Dim getratingh As Decimal
-        Dim getratinga As Decimal
+        Dim homerating As Decimal
+        Dim awayrating As Decimal
         Dim RatingDomH As String
         Dim RatingDomA As String
-        Dim hydstr As String
-        Dim aydstr As String
-        Dim ahws(1) As Integer
-        Dim ahls(1) As Integer
+        Dim homestats As String
+        Dim awaystats As String
+        Dim allws(1) As Integer
+        Dim allls(1) As Integer
         Dim homews(1) As Integer
         Dim homels(1) As Integer
         Dim awayws(1) As Integer
@@ -59,8 +59,8 @@ Public Class FixtureView
         Dim compindex As Integer
         Dim rowamount As Integer
         Dim awayrowamount As Integer
-        Dim hrtf As Integer
-        Dim tcnt As Integer
+        Dim recentmatches As Integer
+        Dim combinedmatches As Integer
         Dim matchcount As Integer
         Dim combinedfor As Integer
         Dim combinedagainst As Integer
@@ -74,14 +74,14 @@ Public Class FixtureView
         Dim awayagainst As Integer
         Dim avgfor As String
         Dim avgagainst As String
-        Dim ltfitstr As String
+        Dim overstr As String
         Dim tooltipstr As String
         Dim tooltipastr As String
         Dim tthcolor As System.Drawing.Color
         Dim tthacolor As System.Drawing.Color
         Dim homestrongattack, homeweakattack, homestrongdefence, homeweakdefence As Boolean
         Dim awaystrongattack, awayweakattack, awaystrongdefence, awayweakdefence As Boolean
-        Dim grc() As String
+        Dim overparts() As String
 
         Dim sqlcmd As New OleDbCommand
         Dim sqlstr As String = ""
@@ -136,7 +136,7 @@ Public Class FixtureView
 
         BeforeDate = DateTimePicker1.Value.ToString("yyyyMMdd")
 
-        ReDim homerow(4)
+        ReDim fixture(4)
         ReDim homeresult(4)
         ReDim homedateres(4)
         ReDim homegoaldiff(4)
@@ -149,7 +149,7 @@ Public Class FixtureView
         rowamount = 0
         awayrowamount = 0
         watched = False
-        selectedappend = 0
+        fixtureid = 0
         matchcount = 0
         combinedfor = 0
         combinedagainst = 0
@@ -159,29 +159,29 @@ Public Class FixtureView
             For rowcounter = 0 To UBound(fixtures)
 
                 If fixtures(rowcounter).Length <> 0 Then
-                    homerow = Split(fixtures(rowcounter), ",")
+                    fixture = Split(fixtures(rowcounter), ",")
 
                     ' Removes one trailing tab or space so the away name can match TeamName. Only
                     ' a single character is removed.
-                    If Strings.Right(homerow(1), 1) = vbTab Or Strings.Right(homerow(1), 1) = " " Then
-                        homerow(1) = Strings.Left(homerow(1), homerow(1).Length - 1)
+                    If Strings.Right(fixture(1), 1) = vbTab Or Strings.Right(fixture(1), 1) = " " Then
+                        fixture(1) = Strings.Left(fixture(1), fixture(1).Length - 1)
                     End If
 
                     ' The watch flag is stored as text. "1" marks a watched fixture and "" or "0"
                     ' an unwatched one.
-                    If homerow(2) = "" Or homerow(2) = "0" Then
+                    If fixture(2) = "" Or fixture(2) = "0" Then
                         watched = False
-                    ElseIf homerow(2) = "1" Then
+                    ElseIf fixture(2) = "1" Then
                         watched = True
 
                     End If
 
-                    selectedappend = homerow(3)
+                    fixtureid = fixture(3)
 
                     ' Setting compindex past the upper bound ends the search after the first
                     ' match. When nothing matches, flagimage keeps its earlier value.
                     For compindex = 0 To UBound(Form1.competitionlist)
-                        If Form1.competitionlist(compindex) = homerow(4) Then
+                        If Form1.competitionlist(compindex) = fixture(4) Then
 
                             flagimage = Form1.competitionflags(compindex)
                             compindex = 500
@@ -190,27 +190,27 @@ Public Class FixtureView
 
                     ' A team with no Teams row gets no rating, streaks or stats, not the previous
                     ' fixture's.
-                    getratingh = 0
-                    getratinga = 0
-                    hydstr = Nothing
-                    aydstr = Nothing
-                    ReDim ahws(1), ahls(1), homews(1), homels(1), awayws(1), awayls(1)
+                    homerating = 0
+                    awayrating = 0
+                    homestats = Nothing
+                    awaystats = Nothing
+                    ReDim allws(1), allls(1), homews(1), homels(1), awayws(1), awayls(1)
 
                     selcommand = New OleDbCommand("SELECT * FROM Teams WHERE TeamName = ?", con)
-                    selcommand.Parameters.AddWithValue("?", homerow(0))
+                    selcommand.Parameters.AddWithValue("?", fixture(0))
                     rec = selcommand.ExecuteReader
 
                     Do While rec.Read
-                        getratingh = rec("Rating")
-                        ahls(0) = rec("AllLossStreak")
-                        ahws(0) = rec("AllWinStreak")
+                        homerating = rec("Rating")
+                        allls(0) = rec("AllLossStreak")
+                        allws(0) = rec("AllWinStreak")
                         homels(0) = rec("HomeLossStreak")
                         homews(0) = rec("HomeWinStreak")
                         awayls(0) = rec("AwayLossStreak")
                         awayws(0) = rec("AwayWinStreak")
 
                         If Not rec("HomeStats") Is DBNull.Value Then
-                            hydstr = rec("HomeStats")
+                            homestats = rec("HomeStats")
 
                         End If
 
@@ -218,20 +218,20 @@ Public Class FixtureView
                     rec.Close()
 
                     selcommand = New OleDbCommand("SELECT * FROM Teams WHERE TeamName = ?", con)
-                    selcommand.Parameters.AddWithValue("?", homerow(1))
+                    selcommand.Parameters.AddWithValue("?", fixture(1))
                     rec = selcommand.ExecuteReader
 
                     Do While rec.Read
-                        getratinga = rec("Rating")
-                        ahls(1) = rec("AllLossStreak")
-                        ahws(1) = rec("AllWinStreak")
+                        awayrating = rec("Rating")
+                        allls(1) = rec("AllLossStreak")
+                        allws(1) = rec("AllWinStreak")
                         homels(1) = rec("HomeLossStreak")
                         homews(1) = rec("HomeWinStreak")
                         awayls(1) = rec("AwayLossStreak")
                         awayws(1) = rec("AwayWinStreak")
 
                         If Not rec("AwayStats") Is DBNull.Value Then
-                            aydstr = rec("AwayStats")
+                            awaystats = rec("AwayStats")
 
                         End If
 
@@ -240,16 +240,16 @@ Public Class FixtureView
 
                     ' The positive gap goes in the stronger side's column and the other is left
                     ' blank. For example, 62.5 against 55 puts "7.5" under HRat.
-                    If (getratingh - getratinga) > 0 Then
-                        RatingDomH = getratingh - getratinga
+                    If (homerating - awayrating) > 0 Then
+                        RatingDomH = homerating - awayrating
                         RatingDomA = ""
                     Else
-                        RatingDomA = getratinga - getratingh
+                        RatingDomA = awayrating - homerating
                         RatingDomH = ""
 
                     End If
 
-                    If (getratingh - getratinga) = 0 Then
+                    If (homerating - awayrating) = 0 Then
                         RatingDomH = "0"
                         RatingDomA = "0"
                     End If
@@ -284,7 +284,7 @@ Public Class FixtureView
                     awaydateres(2) = ""
                     awaydateres(3) = ""
                     awaydateres(4) = ""
-                    hrtf = 0
+                    recentmatches = 0
                     overcount = 0
                     matchcount = 0
                     combinedfor = 0
@@ -293,7 +293,7 @@ Public Class FixtureView
                     avgfor = "-"
                     teamfor = 0
                     teamagainst = 0
-                    tcnt = 0
+                    combinedmatches = 0
                     homefor = 0
                     homeagainst = 0
                     homegames = 0
@@ -305,8 +305,8 @@ Public Class FixtureView
                     ' the latest match in slot 0, which the HLG1 and ALG1 columns show.
                     selcommand = New OleDbCommand("SELECT * FROM Matches WHERE MatchDate <  ? AND (HomeTeam = ? OR AwayTeam = ?) ORDER BY MatchDate DESC", con)
                     selcommand.Parameters.AddWithValue("?", CInt(BeforeDate))
-                    selcommand.Parameters.AddWithValue("?", homerow(0))
-                    selcommand.Parameters.AddWithValue("?", homerow(0))
+                    selcommand.Parameters.AddWithValue("?", fixture(0))
+                    selcommand.Parameters.AddWithValue("?", fixture(0))
                     rec = selcommand.ExecuteReader
                     rowamount = 0
                     Do While rec.Read And rowamount < 5
@@ -315,8 +315,8 @@ Public Class FixtureView
                         ' and away goals. The difference of 4 and 5 is used as the rating gap, as
                         ' the "Ratings Tied" text shows. Reordering the Matches columns changes
                         ' all of these.
-                        If rec(2) = homerow(0) Then
-                            hrtf = hrtf + 1
+                        If rec(2) = fixture(0) Then
+                            recentmatches = recentmatches + 1
                             If rec("HomeGoals") + rec("AwayGoals") > 2.5 Then
                                 overcount = overcount + 1
                             End If
@@ -327,7 +327,7 @@ Public Class FixtureView
                             homegoaldiff(rowamount) = rec(6) - rec(7)
                             teamfor = teamfor + rec(6)
                             teamagainst = teamagainst + rec(7)
-                            tcnt = tcnt + 1
+                            combinedmatches = combinedmatches + 1
 
                             If CDbl(homegoaldiff(rowamount)) > 0 Then
                                 ' Slots 0-4 of amom hold the home team's last five and slots 5-9
@@ -352,12 +352,12 @@ Public Class FixtureView
                             If CDbl(homeresult(rowamount)) < 0 Then
                                 ' The minus sign is removed so that a gap of "-4.2" reads "behind
                                 ' by 4.2".
-                                homedateres(rowamount) = homedateres(rowamount) & homerow(0) & " behind by " & Replace(homeresult(rowamount), "-", "")
+                                homedateres(rowamount) = homedateres(rowamount) & fixture(0) & " behind by " & Replace(homeresult(rowamount), "-", "")
 
                             ElseIf CDbl(homeresult(rowamount)) = 0 Then
                                 homedateres(rowamount) = homedateres(rowamount) & "Ratings Tied"
                             Else
-                                homedateres(rowamount) = homedateres(rowamount) & homerow(0) & " ahead by " & homeresult(rowamount)
+                                homedateres(rowamount) = homedateres(rowamount) & fixture(0) & " ahead by " & homeresult(rowamount)
 
                             End If
 
@@ -366,14 +366,14 @@ Public Class FixtureView
                             homeresult(rowamount) = ResultCalculate(CDec(homeresult(rowamount)), CInt(homegoaldiff(rowamount)))
 
                         Else
-                            hrtf = hrtf + 1
+                            recentmatches = recentmatches + 1
                             If rec("HomeGoals") + rec("AwayGoals") > 2.5 Then
                                 overcount = overcount + 1
                             End If
 
                             homegoaldiff(rowamount) = rec(7) - rec(6)
                             teamfor = teamfor + rec(7)
-                            tcnt = tcnt + 1
+                            combinedmatches = combinedmatches + 1
                             teamagainst = teamagainst + rec(6)
 
                             If CDbl(homegoaldiff(rowamount)) > 0 Then
@@ -392,12 +392,12 @@ Public Class FixtureView
                             homedateres(rowamount) = homedateres(rowamount) & rec(2) & " " & rec(6) & "-" & rec(7) & " " & rec(3) & " - "
 
                             If CDbl(homeresult(rowamount)) < 0 Then
-                                homedateres(rowamount) = homedateres(rowamount) & homerow(0) & " behind by " & Replace(homeresult(rowamount), "-", "")
+                                homedateres(rowamount) = homedateres(rowamount) & fixture(0) & " behind by " & Replace(homeresult(rowamount), "-", "")
 
                             ElseIf CDbl(homeresult(rowamount)) = 0 Then
                                 homedateres(rowamount) = homedateres(rowamount) & "Ratings Tied"
                             Else
-                                homedateres(rowamount) = homedateres(rowamount) & homerow(0) & " ahead by " & homeresult(rowamount)
+                                homedateres(rowamount) = homedateres(rowamount) & fixture(0) & " ahead by " & homeresult(rowamount)
 
                             End If
 
@@ -411,7 +411,8 @@ Public Class FixtureView
                     rec.Close()
 
                     ' These totals are for the home team alone and are reset below. combinedfor,
-                    ' combinedagainst, tcnt, hrtf and overcount keep adding across both teams.
+                    ' combinedagainst, combinedmatches, recentmatches and overcount keep adding across
+                    ' both teams.
                     homegames = matchcount
                     homefor = teamfor
                     homeagainst = teamagainst
@@ -422,14 +423,14 @@ Public Class FixtureView
 
                     selcommand = New OleDbCommand("SELECT * FROM Matches WHERE MatchDate <  ? AND (HomeTeam = ? OR AwayTeam = ?) ORDER BY MatchDate DESC", con)
                     selcommand.Parameters.AddWithValue("?", CInt(BeforeDate))
-                    selcommand.Parameters.AddWithValue("?", homerow(1))
-                    selcommand.Parameters.AddWithValue("?", homerow(1))
+                    selcommand.Parameters.AddWithValue("?", fixture(1))
+                    selcommand.Parameters.AddWithValue("?", fixture(1))
                     rec = selcommand.ExecuteReader
                     awayrowamount = 0
                     Do While rec.Read And awayrowamount < 5
 
-                        If rec(2) = homerow(1) Then
-                            hrtf = hrtf + 1
+                        If rec(2) = fixture(1) Then
+                            recentmatches = recentmatches + 1
                             If rec("HomeGoals") + rec("AwayGoals") > 2.5 Then
                                 overcount = overcount + 1
                             End If
@@ -437,7 +438,7 @@ Public Class FixtureView
                             awaygoaldiff(awayrowamount) = rec(6) - rec(7)
                             teamfor = teamfor + rec(6)
                             teamagainst = teamagainst + rec(7)
-                            tcnt = tcnt + 1
+                            combinedmatches = combinedmatches + 1
 
                             If CDbl(awaygoaldiff(awayrowamount)) > 0 Then
                                 amom(awayrowamount + 5) = True
@@ -455,19 +456,19 @@ Public Class FixtureView
                             awaydateres(awayrowamount) = awaydateres(awayrowamount) & rec(2) & " " & rec(6) & "-" & rec(7) & " " & rec(3) & " - "
 
                             If CDbl(awayresult(awayrowamount)) < 0 Then
-                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & homerow(1) & " behind by " & Replace(awayresult(awayrowamount), "-", "")
+                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & fixture(1) & " behind by " & Replace(awayresult(awayrowamount), "-", "")
 
                             ElseIf CDbl(awayresult(awayrowamount)) = 0 Then
                                 awaydateres(awayrowamount) = awaydateres(awayrowamount) & "Ratings Tied"
                             Else
-                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & homerow(1) & " ahead by " & awayresult(awayrowamount)
+                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & fixture(1) & " ahead by " & awayresult(awayrowamount)
 
                             End If
 
                             awayresult(awayrowamount) = ResultCalculate(CDec(awayresult(awayrowamount)), CInt(awaygoaldiff(awayrowamount)))
 
                         Else
-                            hrtf = hrtf + 1
+                            recentmatches = recentmatches + 1
                             If rec("HomeGoals") + rec("AwayGoals") > 2.5 Then
                                 overcount = overcount + 1
                             End If
@@ -475,7 +476,7 @@ Public Class FixtureView
                             teamfor = teamfor + rec(7)
                             teamagainst = teamagainst + rec(6)
                             awaygoaldiff(awayrowamount) = rec(7) - rec(6)
-                            tcnt = tcnt + 1
+                            combinedmatches = combinedmatches + 1
 
                             If CDbl(awaygoaldiff(awayrowamount)) > 0 Then
                                 amom(awayrowamount + 5) = True
@@ -493,12 +494,12 @@ Public Class FixtureView
                             awaydateres(awayrowamount) = awaydateres(awayrowamount) & rec(2) & " " & rec(6) & "-" & rec(7) & " " & rec(3) & " - "
 
                             If CDbl(awayresult(awayrowamount)) < 0 Then
-                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & homerow(1) & " behind by " & Replace(awayresult(awayrowamount), "-", "")
+                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & fixture(1) & " behind by " & Replace(awayresult(awayrowamount), "-", "")
 
                             ElseIf CDbl(awayresult(awayrowamount)) = 0 Then
                                 awaydateres(awayrowamount) = awaydateres(awayrowamount) & "Ratings Tied"
                             Else
-                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & homerow(1) & " ahead by " & awayresult(awayrowamount)
+                                awaydateres(awayrowamount) = awaydateres(awayrowamount) & fixture(1) & " ahead by " & awayresult(awayrowamount)
 
                             End If
 
@@ -516,9 +517,9 @@ Public Class FixtureView
 
                     '*********** FIGURE AVERAGES
 
-                    If tcnt > 8 Then
-                        avgfor = FormatNumber(combinedfor / tcnt, 2)
-                        avgagainst = FormatNumber(combinedagainst / tcnt, 2)
+                    If combinedmatches > 8 Then
+                        avgfor = FormatNumber(combinedfor / combinedmatches, 2)
+                        avgagainst = FormatNumber(combinedagainst / combinedmatches, 2)
 
                     Else
                         avgfor = "-"
@@ -581,22 +582,22 @@ Public Class FixtureView
                     ' The side in capitals is the one with the strong unit, matching the tooltips
                     ' on the two text boxes.
                     If homestrongattack And awayweakdefence Then
-                        txt_strongattacks.Text = txt_strongattacks.Text & UCase(homerow(0)) & " vs. " & homerow(1) & vbCrLf
+                        txt_strongattacks.Text = txt_strongattacks.Text & UCase(fixture(0)) & " vs. " & fixture(1) & vbCrLf
 
                     End If
 
                     If homeweakattack And awaystrongdefence Then
-                        txt_weakattacks.Text = txt_weakattacks.Text & homerow(0) & " vs. " & UCase(homerow(1)) & vbCrLf
+                        txt_weakattacks.Text = txt_weakattacks.Text & fixture(0) & " vs. " & UCase(fixture(1)) & vbCrLf
 
                     End If
 
                     If awaystrongattack And homeweakdefence Then
-                        txt_strongattacks.Text = txt_strongattacks.Text & homerow(0) & " vs. " & UCase(homerow(1)) & vbCrLf
+                        txt_strongattacks.Text = txt_strongattacks.Text & fixture(0) & " vs. " & UCase(fixture(1)) & vbCrLf
 
                     End If
 
                     If awayweakattack And homestrongdefence Then
-                        txt_weakattacks.Text = txt_weakattacks.Text & UCase(homerow(0)) & " vs. " & homerow(1) & vbCrLf
+                        txt_weakattacks.Text = txt_weakattacks.Text & UCase(fixture(0)) & " vs. " & fixture(1) & vbCrLf
 
                     End If
 
@@ -649,13 +650,13 @@ Public Class FixtureView
                     ' The text has the form "overs / matches", such as "7 / 10". It counts both
                     ' teams' matches and shows "-" when fewer than 4 were found. The spaces around
                     ' the slash are needed by the split further down.
-                    If hrtf > 0 Then
-                        ltfitstr = overcount & " / " & hrtf
+                    If recentmatches > 0 Then
+                        overstr = overcount & " / " & recentmatches
 
                     End If
 
-                    If hrtf < 4 Then
-                        ltfitstr = "-"
+                    If recentmatches < 4 Then
+                        overstr = "-"
 
                     End If
 
@@ -665,12 +666,12 @@ Public Class FixtureView
                     ' flag, 3 Home, 4 HRat, 5-9 HLG, 10 Away, 11 ARat, 12-16 ALG, 17 CAvF, 18
                     ' CAvA, 19 2.5+, 20 HomeData, 21 AwayData, 22-26 HGC, 27-31 AGC. The hover
                     ' handler and the Tag lines below index cells by these positions.
-                    DataGridView1.Rows.Add(watched, selectedappend, My.Resources.ResourceManager.GetObject(flagimage), homerow(0), RatingDomH, fxtresult(0), fxtresult(1), fxtresult(2), fxtresult(3), fxtresult(4), homerow(1), RatingDomA, fxtresult(5), fxtresult(6), fxtresult(7), fxtresult(8), fxtresult(9), avgfor, avgagainst, ltfitstr, hydstr, aydstr, homedateres(0), homedateres(1), homedateres(2), homedateres(3), homedateres(4), awaydateres(0), awaydateres(1), awaydateres(2), awaydateres(3), awaydateres(4))
+                    DataGridView1.Rows.Add(watched, fixtureid, My.Resources.ResourceManager.GetObject(flagimage), fixture(0), RatingDomH, fxtresult(0), fxtresult(1), fxtresult(2), fxtresult(3), fxtresult(4), fixture(1), RatingDomA, fxtresult(5), fxtresult(6), fxtresult(7), fxtresult(8), fxtresult(9), avgfor, avgagainst, overstr, homestats, awaystats, homedateres(0), homedateres(1), homedateres(2), homedateres(3), homedateres(4), awaydateres(0), awaydateres(1), awaydateres(2), awaydateres(3), awaydateres(4))
                     showme = 1
 
                     ' rowcounter matches the row just added, because every fixtures entry contains
                     ' commas and is never empty, so each entry adds exactly one row.
-                    DataGridView1.Rows(rowcounter).Cells(2).ToolTipText = homerow(4)
+                    DataGridView1.Rows(rowcounter).Cells(2).ToolTipText = fixture(4)
 
                     tooltipstr = ""
                     tooltipastr = ""
@@ -680,8 +681,8 @@ Public Class FixtureView
                     ' replaces it. The all-games streak is added only when it is longer.
                     If homews(0) > 3 Then
 
-                        If ahws(0) > homews(0) Then
-                            tooltipstr = homews(0) & " game home win streak (" & ahws(0) & " all games win streak)"
+                        If allws(0) > homews(0) Then
+                            tooltipstr = homews(0) & " game home win streak (" & allws(0) & " all games win streak)"
                         Else
                             tooltipstr = homews(0) & " game home win streak"
 
@@ -692,8 +693,8 @@ Public Class FixtureView
                     End If
 
                     If awayws(1) > 3 Then
-                        If ahws(1) > awayws(1) Then
-                            tooltipastr = awayws(1) & " game away win streak (" & ahws(1) & " all games win streak)"
+                        If allws(1) > awayws(1) Then
+                            tooltipastr = awayws(1) & " game away win streak (" & allws(1) & " all games win streak)"
 
                         Else
                             tooltipastr = awayws(1) & " game away win streak"
@@ -703,8 +704,8 @@ Public Class FixtureView
                     End If
 
                     If homels(0) > 3 Then
-                        If ahls(0) > homels(0) Then
-                            tooltipstr = homels(0) & " game home losing streak (" & ahls(0) & " all games losing streak)"
+                        If allls(0) > homels(0) Then
+                            tooltipstr = homels(0) & " game home losing streak (" & allls(0) & " all games losing streak)"
                         Else
                             tooltipstr = homels(0) & " game home losing streak"
                         End If
@@ -714,8 +715,8 @@ Public Class FixtureView
                     End If
 
                     If awayls(1) > 3 Then
-                        If ahls(1) > awayls(1) Then
-                            tooltipastr = awayls(1) & " game away losing streak (" & ahls(1) & " all games losing streak)"
+                        If allls(1) > awayls(1) Then
+                            tooltipastr = awayls(1) & " game away losing streak (" & allls(1) & " all games losing streak)"
                         Else
                             tooltipastr = awayls(1) & " game away losing streak"
 
@@ -759,7 +760,7 @@ Public Class FixtureView
             txt_fixturecount.Text = DataGridView1.Rows.Count & " Fixture Loaded"
 
         End If
-        ReDim grc(2)
+        ReDim overparts(2)
 
         Do While rowcounter < DataGridView1.Rows.Count
             If DataGridView1.Rows(rowcounter).Cells("CAvF").Value <> "-" Then
@@ -783,15 +784,15 @@ Public Class FixtureView
 
             If DataGridView1.Rows(rowcounter).Cells("ScorePred").Value <> "-" Then
 
-                Dim stringed As String = DataGridView1.Rows(rowcounter).Cells("ScorePred").Value.ToString()
+                Dim overtext As String = DataGridView1.Rows(rowcounter).Cells("ScorePred").Value.ToString()
                 ' "8 / 10" splits into "8", "/" and "10". A ratio of 0.8 is over 0.75 and turns
                 ' green, while a ratio under 0.25 turns blue.
-                grc = stringed.Split(" "c)
+                overparts = overtext.Split(" "c)
 
-                If CDec(grc(0) / grc(2)) > 0.75 Then
+                If CDec(overparts(0) / overparts(2)) > 0.75 Then
                     DataGridView1.Rows(rowcounter).Cells("ScorePred").Style.BackColor = System.Drawing.Color.LightGreen
 
-                ElseIf CDec(grc(0) / grc(2)) < 0.25 Then
+                ElseIf CDec(overparts(0) / overparts(2)) < 0.25 Then
                     DataGridView1.Rows(rowcounter).Cells("ScorePred").Style.BackColor = System.Drawing.Color.LightBlue
 
                 End If
@@ -909,33 +910,33 @@ Public Class FixtureView
 
             Dim awaygcpg As Decimal
             Dim awaygpg As Decimal
-            Dim haway As Decimal
-            Dim hhomegoals As Decimal
-            Dim haltstr() As String
+            Dim homegcpg As Decimal
+            Dim homegpg As Decimal
+            Dim statparts() As String
 
             ' The stats string splits on "//" into played, won, drawn, lost, for, against and
             ' overs. For example, "10//6//2//2//18//9//5" gives 1.80 and 0.90 per game and "5/10"
             ' overs.
-            haltstr = Split(DataGridView1.Rows(e.RowIndex).Cells("HomeData").Value, "//")
+            statparts = Split(DataGridView1.Rows(e.RowIndex).Cells("HomeData").Value, "//")
 
             ' With zero matches played, the per-game figures are set to 0 instead of being
             ' divided.
-            If CInt(haltstr(0)) > 0 Then
-                hhomegoals = FormatNumber(haltstr(4) / haltstr(0), 2)
-                haway = FormatNumber(haltstr(5) / haltstr(0), 2)
+            If CInt(statparts(0)) > 0 Then
+                homegpg = FormatNumber(statparts(4) / statparts(0), 2)
+                homegcpg = FormatNumber(statparts(5) / statparts(0), 2)
 
             Else
 
-                hhomegoals = 0
-                haway = 0
+                homegpg = 0
+                homegcpg = 0
 
             End If
-            DataGridView3.Rows.Add(DataGridView1.Rows(e.RowIndex).Cells(3).Value, haltstr(0), haltstr(1), haltstr(2), haltstr(3), haltstr(4), haltstr(5), hhomegoals, haway, haltstr(6) & "/" & haltstr(0))
-            haltstr = Split(DataGridView1.Rows(e.RowIndex).Cells("AwayData").Value, "//")
+            DataGridView3.Rows.Add(DataGridView1.Rows(e.RowIndex).Cells(3).Value, statparts(0), statparts(1), statparts(2), statparts(3), statparts(4), statparts(5), homegpg, homegcpg, statparts(6) & "/" & statparts(0))
+            statparts = Split(DataGridView1.Rows(e.RowIndex).Cells("AwayData").Value, "//")
 
-            If CInt(haltstr(0)) > 0 Then
-                awaygpg = FormatNumber(haltstr(4) / haltstr(0), 2)
-                awaygcpg = FormatNumber(haltstr(5) / haltstr(0), 2)
+            If CInt(statparts(0)) > 0 Then
+                awaygpg = FormatNumber(statparts(4) / statparts(0), 2)
+                awaygcpg = FormatNumber(statparts(5) / statparts(0), 2)
 
             Else
 
@@ -943,7 +944,7 @@ Public Class FixtureView
                 awaygcpg = 0
 
             End If
-            DataGridView3.Rows.Add(DataGridView1.Rows(e.RowIndex).Cells(10).Value, haltstr(0), haltstr(1), haltstr(2), haltstr(3), haltstr(4), haltstr(5), awaygpg, awaygcpg, haltstr(6) & "/" & haltstr(0))
+            DataGridView3.Rows.Add(DataGridView1.Rows(e.RowIndex).Cells(10).Value, statparts(0), statparts(1), statparts(2), statparts(3), statparts(4), statparts(5), awaygpg, awaygcpg, statparts(6) & "/" & statparts(0))
 
             DataGridView3.RowTemplate.Height = 37
             curteam.Text = DataGridView1.Rows(e.RowIndex).Cells(3).Value
