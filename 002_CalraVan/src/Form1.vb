@@ -199,7 +199,7 @@ Public Class Form1
 
             Dim fullcontent, filepath As String
             Dim contentlines() As String
-            Dim ratingslinecount, fixturelinecount, competitioncount As Integer
+            Dim ratingslinecount, fixturelinecount, seasonlinecount As Integer
             Dim checkteam As String
             Dim fixturelines(), ratingslines(), seasonlines() As String
 
@@ -218,7 +218,7 @@ Public Class Form1
 
             ratingslinecount = 0
             fixturelinecount = 0
-            competitioncount = 0
+            seasonlinecount = 0
             'Divide the content into lines.
             contentlines = fullcontent.Split(vbNewLine)
             Dim counter As Integer = 0
@@ -237,9 +237,9 @@ Public Class Form1
                     fixturelines(fixturelinecount) = contentlines(counter)
                     fixturelinecount = fixturelinecount + 1
                 ElseIf Strings.Right(competition(0), 1) = "T" Then
-                    ReDim Preserve seasonlines(competitioncount)
-                    seasonlines(competitioncount) = contentlines(counter)
-                    competitioncount = competitioncount + 1
+                    ReDim Preserve seasonlines(seasonlinecount)
+                    seasonlines(seasonlinecount) = contentlines(counter)
+                    seasonlinecount = seasonlinecount + 1
                 End If
 
             Next
@@ -362,7 +362,7 @@ Public Class Form1
             Button8.Text = "Updating Team Ratings..."
             Application.DoEvents()
 
-            For counter = 0 To competitioncount - 1
+            For counter = 0 To seasonlinecount - 1
                 Dim league() As String = Split(seasonlines(counter), ",")
                 'Check if team is in DB first:
                 Dim cmd As New OleDb.OleDbCommand("SELECT COUNT(*) FROM Teams WHERE TeamName = ?", con)
